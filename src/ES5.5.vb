@@ -1,0 +1,2 @@
+Partial Module ES5
+End Module

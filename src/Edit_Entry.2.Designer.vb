@@ -1,0 +1,50 @@
+Partial Class Edit_Entry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EditEntry_ToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_MenuSaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents EntryEdit_IDText As System.Windows.Forms.TextBox
+    Friend WithEvents EntryEdit_IDLabel As System.Windows.Forms.Label
+    Friend WithEvents EntryEdit_SongTitleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EntryEdit_ArtistsLabel As System.Windows.Forms.Label
+    Friend WithEvents EntryEdit_SongTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents EntryEdit_CountryLabel As System.Windows.Forms.Label
+    Friend WithEvents EntryEdit_YearLabel As System.Windows.Forms.Label
+    Friend WithEvents EntryEdit_YearTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents EditEntry_VideosGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents EntryEdit_VideosListview As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ContestEdit_VideosToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_VideosAddToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_VideosEditToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_VideosDeleteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_VideosUpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_VideosDownToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EditEntry_MusicGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents EntryEdit_MusicListview As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ContestEdit_MusicToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_MusicAddToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_MusicEditToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_MusicDeleteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_MusicUpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_MusicDownToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EditEntry_PicturesGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents EntryEdit_PicturesListview As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CountryEdit_PicturesToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_PicturesAddToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_PicturesEditToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_PicturesDeleteToolStripButton As System.Windows.Forms.ToolStripButton
+End Class

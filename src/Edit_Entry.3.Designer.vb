@@ -1,0 +1,54 @@
+Partial Class Edit_Entry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EntryEdit_PicturesUpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_PicturesDownToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents EditEntry_LinksGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents EntryEdit_LinksListview As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CountryEdit_LinksToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_LinksAddToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_LinksEditToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_LinksDeleteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_LinksUpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EntryEdit_LinksDownToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents EntryEdit_ArtistsListView As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents EntryEdit_ArtistsAddToolStripButton As ToolStripButton
+    Friend WithEvents EntryEdit_ArtistsEditToolStripButton As ToolStripButton
+    Friend WithEvents EntryEdit_ArtistsDeleteToolStripButton As ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents EntryEdit_ArtistsUpToolStripButton As ToolStripButton
+    Friend WithEvents EntryEdit_ArtistsDownToolStripButton As ToolStripButton
+    Friend WithEvents EntryEdit_Final_Panel As Panel
+    Friend WithEvents EntryEdit_Final_PointsLabel As Label
+    Friend WithEvents EntryEdit_Final_PositionLabel As Label
+    Friend WithEvents EntryEdit_Final_OrderLabel As Label
+    Friend WithEvents EntryEdit_Final_PointsNumericUpDown As NumericUpDown
+    Friend WithEvents EntryEdit_Final_PositionNumericUpDown As NumericUpDown
+    Friend WithEvents EntryEdit_Final_OrderNumericUpDown As NumericUpDown
+    Friend WithEvents EntryEdit_FinalCheckBox As CheckBox
+    Friend WithEvents EntryEdit_Semifinal_Panel As Panel
+    Friend WithEvents EntryEdit_Semifinal_PointsLabel As Label
+    Friend WithEvents EntryEdit_Semifinal_PositionLabel As Label
+    Friend WithEvents EntryEdit_Semifinal_OrderLabel As Label
+    Friend WithEvents EntryEdit_Semifinal_PointsNumericUpDown As NumericUpDown
+    Friend WithEvents EntryEdit_Semifinal_PositionNumericUpDown As NumericUpDown
+    Friend WithEvents EntryEdit_Semifinal_OrderNumeric As NumericUpDown
+    Friend WithEvents EntryEdit_Semifinal_NumberComboBox As ComboBox
+    Friend WithEvents EntryEdit_Semifinal_NumberLabel As Label
+    Friend WithEvents EntryEdit_SemifinalCheckBox As CheckBox
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents EntryEdit_LyricistsListView As ListView
+    Friend WithEvents ColumnHeader20 As ColumnHeader
+    Friend WithEvents ColumnHeader21 As ColumnHeader
+    Friend WithEvents ColumnHeader22 As ColumnHeader
+    Friend WithEvents ToolStrip3 As ToolStrip
+End Class
