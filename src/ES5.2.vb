@@ -6,9 +6,6 @@ Imports System.Text
 
 Partial Module ES5
     'TRANSLATION
-    Public TranslationFlag As String
-    Public EnglishTranslationVersion As String
-    Public Version_User As String
 
     Public Sub ImportTranslation(languagename As String)
         Dim reader As XmlReader

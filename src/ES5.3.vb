@@ -1,12 +1,5 @@
 Imports System.IO
 Partial Module ES5
-    ''' <summary>
-    ''' These folders are kept without a trailing backslash; every caller adds "\" itself.
-    ''' </summary>
-    Public DirForPic As String
-    Public DirForMusic As String
-    Public DirForVideo As String
-    Public VLCDir, KMPlayerDir, BSPlayerDir As String
 	Public Function ContestImage(ByVal theyear As String) As Image
 		If theyear = "" Then Return My.Resources.noimage1
 
@@ -331,7 +324,7 @@ Partial Module ES5
 			' Initialize a the important shell.dll values
 			If isvideo Then
 				Dim clsidShell32_Shell As New Guid("13709620-C279-11CE-A49E-444553540000")
-				Dim objShell As Shell32.Shell = CType(Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(clsidShell32_Shell)), Shell32.Shell)
+				Dim objShell As Shell32.Shell = CType(CreateObject("Shell.Application"), Shell32.Shell)
 
 				' Assign the directory to get the properties from
 				Dim objFolder As Shell32.Folder = objShell.NameSpace(fileinfo.DirectoryName)

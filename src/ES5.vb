@@ -133,7 +133,9 @@ Partial Module ES5
         If Right(iniDirPathName, 1) = "\" Then Mid(iniDirPathName, Len(iniDirPathName), 1) = Space(1) : iniDirPathName = RTrim(iniDirPathName) 'trim trailing space
         iniLocation = iniDirPathName & "\" & strFileName  'this is the String that includes the whole Directory
 
-        WritePrivateProfileString(strSection, strKeyName, strText, iniLocation)
+        ' Mono's marshalling of a Declare'd String fails on Nothing, so an unset value (such as an
+        ' empty folder that GetString gave as Nothing) is written as "", which reads back the same.
+        WritePrivateProfileString(strSection, strKeyName, strText & "", iniLocation)
         ' Flushing after each write puts every key on disk at once.
         Flush(iniLocation)
     End Sub

@@ -25,11 +25,11 @@ Public Class Edit_Name
         With NameEdit_ParticipationsListView
             .Columns.Clear()
             .Columns.Add(GetTranslationTranslatedTextFromID("@@year"), 90)
-            .Columns.Add(GetTranslationTranslatedTextFromID("@@country"), (.Width - 90 - 10) * 0.33)
+            .Columns.Add(GetTranslationTranslatedTextFromID("@@country"), CInt((.Width - 90 - 10) * 0.33))
             ' Zero width hides this column; it carries the entry index for each row.
             .Columns.Add(GetTranslationTranslatedTextFromID("@@id"), 0)
-            .Columns.Add(GetTranslationTranslatedTextFromID("@@songtitle"), (.Width - 90 - 10) * 0.33)
-            .Columns.Add(GetTranslationTranslatedTextFromID("@@as"), (.Width - 90 - 10) * 0.33)
+            .Columns.Add(GetTranslationTranslatedTextFromID("@@songtitle"), CInt((.Width - 90 - 10) * 0.33))
+            .Columns.Add(GetTranslationTranslatedTextFromID("@@as"), CInt((.Width - 90 - 10) * 0.33))
             .FullRowSelect = True
             .GridLines = True
             .MultiSelect = False
