@@ -557,9 +557,9 @@ Partial Module ES5
                     'read language header
                     Dim creatorofthelanguage As String = ""
                     Dim theflag As String = ""
-                    ReadTranslationHeaderInfo(Strings.Left(filF.ToString, Len(filF.ToString) - 4), creatorofthelanguage, theflag)
+                    ReadTranslationHeaderInfo(Strings.Left(filF.Name, Len(filF.Name) - 4), creatorofthelanguage, theflag)
                     ' The flag read from the header is used as the image key in FlagsSImageList.
-                    .Items.Add(Strings.Left(filF.ToString, Len(filF.ToString) - 4), theflag)
+                    .Items.Add(Strings.Left(filF.Name, Len(filF.Name) - 4), theflag)
                     .Items(.Items.Count - 1).SubItems.Add(creatorofthelanguage)
                 Next
                 .EndUpdate()
@@ -598,7 +598,7 @@ Partial Module ES5
             Dim fileL As System.IO.FileInfo() = dir.GetFiles("*.e5l", IO.SearchOption.TopDirectoryOnly)
             For Each filF As System.IO.FileInfo In fileL
                 ' Names are compared case-insensitively, so "English" matches "english.e5l".
-                If Strings.Left(filF.ToString, Len(filF.ToString) - 4).ToLower = thelanguage.ToLower Then
+                If Strings.Left(filF.Name, Len(filF.Name) - 4).ToLower = thelanguage.ToLower Then
                     Return True
                 End If
             Next

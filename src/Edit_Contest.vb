@@ -39,8 +39,8 @@ Public Class Edit_Contest
 
     Private Sub Edit_Contest_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing from the title bar or with Alt+F4 reports Cancel, so the caller does not treat
-        ' the dialog as saved.
-        If e.CloseReason = Windows.Forms.CloseReason.UserClosing Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        ' the dialog as saved. Mono also says UserClosing when Save sets OK, which stays OK.
+        If e.CloseReason = Windows.Forms.CloseReason.UserClosing And Me.DialogResult <> Windows.Forms.DialogResult.OK Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
     Private Sub Edit_Contest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -67,6 +67,8 @@ Public Class Edit_Contest
         ContestEdit_VideosListview.Items.Clear()
 
         ContestEdit_MenuSaveToolStripButton.Tag = ""
+        ' "0" means no new logo was picked, so a save leaves the logo file alone.
+        ContestEdit_LogoPictureBox.Tag = "0"
 
         With ContestEdit_LinksListview
             ' Column 0 gets 35% and column 1 gets 60% of the list width, and the third column is
@@ -194,7 +196,9 @@ Public Class Edit_Contest
             ContestEdit_SemiFinal2DatePicker.Checked = False
         End If
 
-        ContestEdit_FinalDatePicker.Value = ES_Contests(theContestIndex).FinalDate
+        ' The final picker has the same 1956 minimum, so a contest read with no final date keeps
+        ' the picker's date.
+        If ES_Contests(theContestIndex).FinalDate.Year > 1900 Then ContestEdit_FinalDatePicker.Value = ES_Contests(theContestIndex).FinalDate
 
         ContestEdit_VenueText.Text = ES_Contests(theContestIndex).Venue
 
@@ -374,18 +378,18 @@ Public Class Edit_Contest
 
     End Sub
 
-    ' mode 1 prepares the form for a new contest, any other value for editing an existing one
+    ' mode 1 prepares the form for editing an existing contest, any other value for a new one
     Public Sub ModeActionInitialize(ByVal mode0new1edit As Byte)
         ' ClearAll empties the fields and all four lists and retranslates the captions. This must
         ' run before ImportContestData, because running it afterwards wipes the loaded data.
         ClearAll()
 
         Select Case mode0new1edit
-            Case 1 ' new contest
+            Case 1 ' edit contest
                 ContestEdit_YearText.Enabled = False
-                Me.Text = GetTranslationTranslatedTextFromID("@@addnewcontest")
-            Case Else ' edit contest
+            Case Else ' new contest
                 ContestEdit_YearText.Enabled = True
+                Me.Text = GetTranslationTranslatedTextFromID("@@addnewcontest")
         End Select
     End Sub
 

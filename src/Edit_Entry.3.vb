@@ -112,7 +112,7 @@ Partial Public Class Edit_Entry
 
         EntryEdit_VideosListview.Columns(0).Text = GetTranslationTranslatedTextFromID("@@link")
         EntryEdit_VideosListview.Columns(1).Text = GetTranslationTranslatedTextFromID("@@description")
-        EntryEdit_VideosListview.Columns(2).Text = GetTranslationTranslatedTextFromID("@@startfrom")
+        EntryEdit_VideosListview.Columns(3).Text = GetTranslationTranslatedTextFromID("@@startfrom")
 
         'other-->links
         EditEntry_LinksGroupBox.Text = GetTranslationTranslatedTextFromID("@@links")

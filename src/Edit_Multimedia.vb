@@ -113,8 +113,8 @@ Public Class Edit_Multimedia
 
     Private Sub Edit_Multimedia_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing from the title bar reports UserClosing, so the caller gets Cancel and should
-        ' ignore Transfer_Multimedia.
-        If e.CloseReason = CloseReason.UserClosing Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        ' ignore Transfer_Multimedia. Mono also says UserClosing when Save sets OK, which stays OK.
+        If e.CloseReason = CloseReason.UserClosing And Me.DialogResult <> Windows.Forms.DialogResult.OK Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
     Private Sub MultimediaEdit_MenuInsertFromDiskToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultimediaEdit_MenuInsertFromDiskToolStripButton.Click
