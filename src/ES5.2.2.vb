@@ -63,8 +63,10 @@ Partial Module ES5
                             ' An empty index means the row was added and deleted before saving, so
                             ' there is nothing in the list to remove.
                             If typesplit(0) <> "" Then
-                                ' RemoveAt shifts every later entry down by one.
-                                ES_Multimedia.RemoveAt(typesplit(0))
+                                ' The entry is emptied, not removed, so that the indices held by
+                                ' later rows and lists of the same save stay right; ExportAll
+                                ' removes the emptied entries.
+                                ES_Multimedia(typesplit(0)) = Nothing
                             End If
 
                         End If

@@ -149,6 +149,9 @@ Partial Module ES5
         Dim encoding As New UnicodeEncoding
         Dim writer As XmlTextWriter
         Dim i As Integer
+        ' The entries that a save in the editors deleted were emptied, and go now.
+        ES_Multimedia.RemoveAll(Function(m) m Is Nothing)
+        ES_Links.RemoveAll(Function(l) l Is Nothing)
         Try
             ' Each file is written to a ".tmp" copy first and copied over the real file only after
             ' it is complete, so a failure while writing leaves the previous file untouched.

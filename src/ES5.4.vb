@@ -59,8 +59,8 @@ Partial Module ES5
                             ' is used.
                             Dim typesplit() As String = .Items(i).SubItems(2).Text.Split("|")
                             If typesplit(0) <> "" Then
-                                ' RemoveAt shifts every later entry down by one.
-                                ES_Links.RemoveAt(typesplit(0))
+                                ' Emptied, not removed, as in PutMulltimediaIntoDatabase.
+                                ES_Links(typesplit(0)) = Nothing
                             Else
                                 'Do nothing (Just for the situation of the person adds an extra link and then deletes it in the same instance of Multimedia Edit)
                             End If

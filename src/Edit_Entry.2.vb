@@ -39,6 +39,7 @@ Partial Public Class Edit_Entry
         EntryEdit_PicturesListview.Items.Clear()
         EntryEdit_MusicListview.Items.Clear()
         EntryEdit_VideosListview.Items.Clear()
+        EntryEdit_LinksListview.Items.Clear()
         EntryEdit_NoRateCheckBox.Checked = True
         With EntryEdit_ArtistsListView
             .Columns(0).Width = CInt(.Width * 0.45)
@@ -80,9 +81,10 @@ Partial Public Class Edit_Entry
             ' Video columns share 30 + 50 + 15 = 95% of the width, with the third column hidden.
             .Columns(3).Width = CInt(.Width * 0.15)
         End With
-        ' Builds five star images above the rating track bar. Each call creates five new
-        ' PictureBoxes and adds them to the group box.
+        ' Builds five star images above the rating track bar. Each call replaces the five
+        ' PictureBoxes of the previous call in the group box.
         For i As Byte = 0 To 4 Step 1
+            If StarPics(i) IsNot Nothing Then EntryEdit_RateGroupBox.Controls.Remove(StarPics(i))
             StarPics(i) = New PictureBox
             StarPics(i).Image = StarPicture.Image
             StarPics(i).SizeMode = PictureBoxSizeMode.AutoSize

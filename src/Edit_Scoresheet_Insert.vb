@@ -106,8 +106,8 @@ Public Class Edit_Scoresheet_Insert
         If Not IsNumeric(Me.ScoresheetInsert_MenuSaveToolStripButton.Tag) Then Exit Sub 'We cannot convert the value
         Me.ScoresheetInsert_CountryGComboBox.Text = ES_Scoresheets(CInt(Me.ScoresheetInsert_MenuSaveToolStripButton.Tag)).CountryGive
         Me.ScoresheetInsert_CountryRTextBox.Text = ES_Scoresheets(CInt(Me.ScoresheetInsert_MenuSaveToolStripButton.Tag)).CountryReceive
-        ' Setting Text raises TextChanged, so the totals are recalculated here, before the old
-        ' points and the round below are filled in.
+        ' Setting Text raises TextChanged, which recalculates the totals before the old points and
+        ' the round below are filled in, so they are recalculated again at the end.
         Me.ScoresheetInsert_PointsComboBox.Text = ES_Scoresheets(CInt(Me.ScoresheetInsert_MenuSaveToolStripButton.Tag)).Points
         ' The old points are kept so CalculateTotals can subtract them in edit mode.
         Me.ScoresheetInsert_PointsComboBox.Tag = ES_Scoresheets(CInt(Me.ScoresheetInsert_MenuSaveToolStripButton.Tag)).Points
@@ -123,6 +123,7 @@ Public Class Edit_Scoresheet_Insert
         Else
             Me.ScoresheetInsert_OptionsTypeJuryRadioButton.Checked = True
         End If
+        CalculateTotals()
     End Sub
 
     Private Sub ScoresheetInsert_PointsComboBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles ScoresheetInsert_PointsComboBox.TextChanged

@@ -554,14 +554,15 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' One YouTube address that plays the videos in the playlist's order.
+    ''' One YouTube address that plays the videos in the playlist's order, as an internet shortcut
+    ''' that opens in the browser.
     ''' </summary>
     Public Sub Playlists_CreateYoutubePlaylistAsLink()
         Dim ids As New List(Of String)
         For Each m As Integer In PlaylistIndices()
             ids.Add(GetYouTubeVideoIDFromDatastring(ES_Multimedia(m).Link))
         Next
-        OpenProgram_LocalOrWeb("https://www.youtube.com/watch_videos?video_ids=" & String.Join(",", ids))
+        PlaylistWriteAndOpen("youtubeplaylist.url", "[InternetShortcut]" & vbNewLine & "URL=https://www.youtube.com/watch_videos?video_ids=" & String.Join(",", ids) & vbNewLine)
     End Sub
 
 #End Region

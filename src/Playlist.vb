@@ -450,9 +450,9 @@ Public Class Playlist
                     If .Items(i).Selected Then
                         currentplaylist = New PlaylistStructure()
                         currentplaylist.Index = CInt(.Items(i).SubItems(4).Text)
-                        ' Removal finds the stored entry only if a new PlaylistStructure holding
-                        ' just this Index counts as equal to the one that was added.
-                        ES_Playlist.Remove(currentplaylist)
+                        ' PlaylistStructure has no Equals, so the stored entry is found by its
+                        ' Index.
+                        ES_Playlist.RemoveAll(Function(p) p.Index = currentplaylist.Index)
                     End If
                 Next
             End If

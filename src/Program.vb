@@ -581,8 +581,9 @@ Partial Module ES5
     End Sub
 
     Public Sub ImportUpdateEntries()
-        ' Only the multimedia update list is cleared here before reading.
+        ' Both update lists are cleared here before reading.
         ES_MultimediaUpdate.Clear()
+        ES_LinksUpdate.Clear()
         If My.Computer.FileSystem.FileExists(ESDirectoryPath() & "Adminfiles\userupdate.es5") Then
             Dim readerES5 As XmlReader
             readerES5 = New XmlTextReader(ESDirectoryPath() & "Adminfiles\userupdate.es5") With {.XmlResolver = Nothing}

@@ -157,7 +157,7 @@ Public Class SearchData
                     If ES_Names.Count > 0 Then
                         For i As Integer = 0 To ES_Names.Count - 1
                             ' Trim drops the separating space when one name part is empty.
-                            .Items.Add(Trim(ES_Names(i).Surname & " " & ES_Names(i).FirstName))
+                            .Items.Add(Trim(ES_Names(i).FirstName & " " & ES_Names(i).Surname))
                         Next
                     End If
             End Select

@@ -6,6 +6,7 @@ Public Module Data
         For Each thefile As String In {"data.es5", "userdata.es5", "settings.ini", "links.xml", "print.htm"}
             IO.File.Delete(IO.Path.Combine(AppDir(), thefile))
         Next
+        ReadEuroSettings()
         ImportAll()
         ES_Playlist.Clear()
         ES_MultimediaUpdate.Clear()

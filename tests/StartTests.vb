@@ -76,4 +76,26 @@ Public Class StartTests
         IO.File.Delete(IO.Path.Combine(Data.AppDir(), "langs", "Testish.e5l"))
     End Sub
 
+    <Fact>
+    Public Sub MainLoadShowsTheSavedContestsAndFlags()
+        Data.Fresh()
+        Data.AddCountry("Sweden")
+        ES_Contests.Add(New ContestStructure With {.Year = "2016", .City = "Stockholm", .Venue = "", .Presenters = "", .FinalAct = "", .FinalDate = New Date(2016, 5, 14), .SemifinalDate1 = New Date(1900, 1, 1), .SemifinalDate2 = New Date(1900, 1, 1)})
+        Data.AddEntry("2016", "Sweden", "If I Were Sorry", finalposition:=1, finalpoints:=261)
+        ExportAll()
+        ES_Contests.Clear()
+
+        UI.Run(Sub()
+                   Forms.Main.Show()
+                   With Forms.Main.ContestsListView.Items(0)
+                       Assert.Equal("2016", .Text)
+                       Assert.Equal("Stockholm", .SubItems(1).Text)
+                       Assert.Equal("Sweden", .SubItems(3).Text)
+                   End With
+                   Assert.True(Forms.Main.FlagsSImageList.Images.ContainsKey("Sweden"))
+                   Assert.Equal("Contests", Forms.Main.ContestsTabPage.Text)
+                   Forms.Main.Hide()
+               End Sub)
+    End Sub
+
 End Class

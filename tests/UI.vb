@@ -10,6 +10,7 @@ Public Module UI
     Private Invoker As Control
     Private WithEvents Poller As System.Windows.Forms.Timer
     Private ReadOnly Answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    Private AnswerFailure As Exception
 
     ''' <summary>
     ''' The captions of the message boxes that were closed with OK because no test answered them.
@@ -17,10 +18,10 @@ Public Module UI
     Public ReadOnly Messages As New List(Of String)
 
     ''' <summary>
-    ''' The program's main window, as the other forms reach it.
+    ''' The program's forms by their default instances, as the program's own code reaches them.
     ''' </summary>
-    Public Function MainForm() As Main
-        Return Global.EuroSinging5.My.MyProject.Forms.Main
+    Friend Function Forms() As Global.EuroSinging5.My.MyProject.MyForms
+        Return Global.EuroSinging5.My.MyProject.Forms
     End Function
 
     Public Sub Run(ByVal work As Action)
@@ -39,13 +40,22 @@ Public Module UI
             ready.WaitOne()
         End If
         Dim failure As Exception = Nothing
-        Invoker.Invoke(Sub()
-                           Try
-                               work()
-                           Catch ex As Exception
-                               failure = ex
-                           End Try
-                       End Sub)
+        Dim done As New ManualResetEvent(False)
+        Invoker.BeginInvoke(Sub()
+                                Try
+                                    work()
+                                Catch ex As Exception
+                                    failure = ex
+                                    ' A form left open by a failed test would stop the next ones.
+                                    For Each shown As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        shown.Close()
+                                    Next
+                                End Try
+                                done.Set()
+                            End Sub)
+        If Not done.WaitOne(60000) Then Throw New TimeoutException("The form work did not end; a dialog waits for an answer.")
+        If AnswerFailure IsNot Nothing Then failure = AnswerFailure
+        AnswerFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -63,7 +73,16 @@ Public Module UI
             If i >= 0 Then
                 Dim answer As Action(Of Form) = Answers(i).Value
                 Answers.RemoveAt(i)
-                answer(shown)
+                ' Posted, not called, so that a dialog the answer opens is answered too: the timer
+                ' does not tick while its own Tick runs.
+                Invoker.BeginInvoke(Sub()
+                                        Try
+                                            answer(shown)
+                                        Catch ex As Exception
+                                            AnswerFailure = ex
+                                            shown.DialogResult = DialogResult.Cancel
+                                        End Try
+                                    End Sub)
                 Exit Sub
             ElseIf shown.GetType.Name = "MessageBoxForm" Then
                 Messages.Add(shown.Text)
