@@ -299,8 +299,11 @@ Public Class Edit_Contest
             'save the new file
             Try
                 ' The logo is always written as JPEG under the year's name, whatever format the
-                ' picked file had, because ImportContestData reads only that .jpg path.
-                ContestEdit_LogoPictureBox.Image.Save(ESDirectoryPath() & "Contests\Logos\" & theyear & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                ' picked file had, because ImportContestData reads only that .jpg path. It is written
+                ' through a stream, since Mono's native image save does not read backslash paths.
+                Using LogoFile As New IO.FileStream(ESDirectoryPath() & "Contests\Logos\" & theyear & ".jpg", IO.FileMode.Create)
+                    ContestEdit_LogoPictureBox.Image.Save(LogoFile, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
             Catch ee As Exception
                 MsgBox(ee.Message, MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
             End Try

@@ -259,7 +259,7 @@ Public Class Main
         EntryTabPage.Tag = i
 
         With ES_Entries(i)
-            EntryCoverPictureBox.Image = FlagLImage(.Country)
+            EntryCoverPictureBox.Image = CountryImage(.Country)
             If ShowThumbnailAsCover Then
                 Filter_FillTheTempList(14, .Year, .Country)
                 If TempFilterAndSortListView.Items.Count > 0 Then

@@ -52,6 +52,24 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub PickedLogoIsSavedWhereTheEditorReadsIt()
+        Data.Fresh()
+        IO.Directory.CreateDirectory(IO.Path.Combine(Data.AppDir(), "Contests", "Logos"))
+        IO.File.Delete(IO.Path.Combine(Data.AppDir(), "Contests", "Logos", "2019.jpg"))
+
+        UI.Run(Sub()
+                   Forms.Edit_Contest.ModeActionInitialize(0)
+                   Forms.Edit_Contest.ContestEdit_YearText.Text = "2019"
+                   Forms.Edit_Contest.ContestEdit_LogoPictureBox.Image = New Bitmap(40, 30)
+                   Forms.Edit_Contest.ContestEdit_LogoPictureBox.Tag = "/tmp/logo.png"
+                   Forms.Edit_Contest.ExportContestData("2019")
+                   Forms.Edit_Contest.ModeActionInitialize(1)
+                   Forms.Edit_Contest.ImportContestData("0")
+                   Assert.Equal(40, Forms.Edit_Contest.ContestEdit_LogoPictureBox.Image.Width)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ContestWithoutAFinalDateOpens()
         Data.Fresh()
         ES_Contests.Add(New ContestStructure With {.Year = "1999", .City = "Jerusalem", .FinalDate = ConvertToDate(""), .SemifinalDate1 = ConvertToDate(""), .SemifinalDate2 = ConvertToDate("")})
