@@ -470,7 +470,7 @@ Public Class Main
     ''' Writes thetext beside the exe as thefile and opens it.
     ''' </summary>
     Private Sub PlaylistWriteAndOpen(ByVal thefile As String, ByVal thetext As String)
-        System.IO.File.WriteAllText(ESDirectoryPath() & thefile, thetext, System.Text.Encoding.UTF8)
+        System.IO.File.WriteAllText(ESDirectoryPath() & thefile, thetext, New System.Text.UTF8Encoding(False))
         OpenProgram_LocalOrWeb(ESDirectoryPath() & thefile)
     End Sub
 
