@@ -350,8 +350,8 @@ Partial Module ES5
     End Function
 
     Public Sub ExportUpdateEntries()
-        ' Nothing is written when there are no multimedia updates, even if link updates exist.
-        If ES_MultimediaUpdate.Count = 0 Then Exit Sub
+        ' Nothing is written when neither list holds an update.
+        If ES_MultimediaUpdate.Count = 0 And ES_LinksUpdate.Count = 0 Then Exit Sub
         Dim encoding As New UnicodeEncoding
         Dim writer As XmlTextWriter
         Dim i As Integer

@@ -211,8 +211,8 @@ Public Class Edit_Scoresheet_Insert
 
         PutVoteInDatabase() 'Put the vote in the db
 
-        'Close or add another
-        If Me.ScoresheetInsert_MenuAddAnotherToolStripButton.Checked Then
+        'Close or add another; in edit mode the button is disabled and Save closes, checked or not
+        If Me.ScoresheetInsert_MenuAddAnotherToolStripButton.Checked And Me.ScoresheetInsert_MenuAddAnotherToolStripButton.Enabled Then
             'Add another
             Me.ScoresheetInsert_CountryGComboBox.Text = ""
             ' Only the giving country is cleared. Receiver, points, round and type stay for the

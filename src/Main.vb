@@ -323,7 +323,8 @@ Public Class Main
                 AddToPlaylist(m)
                 If ShowPlaylistAfterAdd Then
                     Playlist.Show()
-                    Playlist.FillPlaylist()
+                    ' The type's button refills the filter and the playlist with that type.
+                    Call {Playlist.Playlist_ShowPicsToolStripButton, Playlist.Playlist_ShowMusicToolStripButton, Playlist.Playlist_ShowVideosToolStripButton}(ES_Multimedia(m).Type).PerformClick()
                 End If
         End Select
     End Sub

@@ -384,7 +384,7 @@ Public Class Options
 
     Private Sub LanguageFill()
         Text = GetTranslationTranslatedTextFromID("@@settings")
-        Options_MenuOKToolStripButton.Text = GetTranslationTranslatedTextFromID("@@save")
+        Options_MenuOKToolStripButton.ToolTipText = GetTranslationTranslatedTextFromID("@@save")
         Options_SettingCheckVersionCheckBox.Text = GetTranslationTranslatedTextFromID("@@checknewversion")
         Options_SettingCheckVersion_BasicCheckBox.Text = GetTranslationTranslatedTextFromID("@@checknewversionbasic")
         Options_SettingCheckVersion_UserCheckBox.Text = GetTranslationTranslatedTextFromID("@@checknewversionuser")

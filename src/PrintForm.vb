@@ -245,9 +245,8 @@ Public Class PrintForm
                     ' GetLyricsFromFile is looked up by year and country. It is only called when
                     ' the lyrics option is checked.
                     Lyrics = GetLyricsFromFile(ES_Entries(I).Year, ES_Entries(I).Country)
-                    ' Only CR LF pairs become <br>. A bare LF stays in the text, and HTML
-                    ' collapses it into a space.
-                    Lyrics = Lyrics.Replace(vbNewLine, "<br>")
+                    ' Every line end, CR LF, LF or CR, becomes <br>.
+                    Lyrics = Lyrics.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).Replace(vbLf, "<br>")
                     Line = Line & "<p align=""center""><font size=""2"">" & Lyrics & "</font></p>" & vbNewLine
                 End If
 

@@ -360,25 +360,15 @@ Partial Module ES5
                                 Else
                                     .FinalAct = ""
                                 End If
-                                ' A missing or unset second semifinal date defaults to two days
-                                ' after the first. For example, 14 May 2019 gives 16 May 2019.
+                                ' A stored 1900-01-01 marks a contest without a second semifinal.
+                                ' A file without the attribute gets two days after the first
+                                ' semifinal: 14 May 2019 gives 16 May 2019.
                                 If readerES5.AttributeCount > 7 Then
                                     readerES5.MoveToAttribute("SemifinalDate2")
                                     .SemifinalDate2 = ConvertToDate(readerES5.Value)
-                                    ' When ConvertToDate yields the 1900 sentinel, the same
-                                    ' two-day default is used. A sentinel first semifinal gives 3
-                                    ' Jan 1900, which still has year 1900 and therefore still
-                                    ' displays as "-".
-                                    If .SemifinalDate2 = DateSerial(1900, 1, 1) Then
-                                        ' DateAdd throws if the result would pass the largest Date
-                                        ' value, so the sentinel is kept in that case.
-                                        Try
-                                            .SemifinalDate2 = DateAdd(DateInterval.Day, 2, .SemifinalDate1)
-                                        Catch ex As Exception
-                                            .SemifinalDate2 = DateSerial(1900, 1, 1)
-                                        End Try
-                                    End If
                                 Else
+                                    ' DateAdd throws if the result would pass the largest Date
+                                    ' value, so the sentinel is kept in that case.
                                     Try
                                         .SemifinalDate2 = DateAdd(DateInterval.Day, 2, .SemifinalDate1)
                                     Catch ex As Exception

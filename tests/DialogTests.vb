@@ -99,6 +99,31 @@ Public Class DialogTests
         Assert.Equal("Italy", ES_Scoresheets.Single.CountryGive)
     End Sub
 
+    <Fact>
+    Public Sub EditedVoteClosesEvenWithAddAnotherChecked()
+        Data.Fresh()
+        Data.AddCountry("Italy") : Data.AddCountry("Netherlands")
+        Data.AddEntry("2019", "Netherlands", "Arcade", finalposition:=1)
+        ES_Scoresheets.Add(New ScoresheetsStructure With {.Year = "2019", .CountryGive = "Italy", .CountryReceive = "Netherlands", .Points = 12, .Participation = 1})
+
+        UI.Run(Sub()
+                   Forms.Edit_Scoresheet.Show()
+                   Forms.Edit_Scoresheet.ImportScoresheetData("2019")
+                   Forms.Edit_Scoresheet.Scoresheet_CountriesListView.Items(0).Selected = True
+                   Forms.Edit_Scoresheet.Scoresheet_VotesListView.Items(0).Selected = True
+                   Forms.Edit_Scoresheet_Insert.ScoresheetInsert_MenuAddAnotherToolStripButton.Checked = True
+                   UI.WhenShown("Edit_Scoresheet_Insert", Sub(f)
+                                                              Forms.Edit_Scoresheet_Insert.ScoresheetInsert_PointsComboBox.Text = "10"
+                                                              Forms.Edit_Scoresheet_Insert.ScoresheetInsert_MenuSaveToolStripButton.PerformClick()
+                                                              Assert.Equal(DialogResult.OK, f.DialogResult)
+                                                          End Sub)
+                   Forms.Edit_Scoresheet.Scoresheet_MenuEditToolStripButton.PerformClick()
+                   Forms.Edit_Scoresheet_Insert.ScoresheetInsert_MenuAddAnotherToolStripButton.Checked = False
+                   Assert.Equal("10", Forms.Edit_Scoresheet.Scoresheet_CountriesListView.Items(0).SubItems(2).Text)
+                   Forms.Edit_Scoresheet.Close()
+               End Sub)
+    End Sub
+
     Private Sub MakeLanguage()
         IO.File.WriteAllText(IO.Path.Combine(Data.AppDir(), "langs", "Testish.e5l"),
             "<?xml version=""1.0""?><ES5TranslationFile><Header Creator=""Tester"" Flag=""Sweden"" /><Line ID=""@@error"" Text=""Fel"" /></ES5TranslationFile>")

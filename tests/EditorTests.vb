@@ -52,6 +52,24 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub SecondSemifinalNotHeldStaysSoAfterARestart()
+        Data.Fresh()
+
+        UI.Run(Sub()
+                   Forms.Edit_Contest.ModeActionInitialize(0)
+                   Forms.Edit_Contest.ContestEdit_YearText.Text = "2019"
+                   Forms.Edit_Contest.ContestEdit_SemiFinal1DatePicker.Value = New Date(2019, 5, 14)
+                   Forms.Edit_Contest.ContestEdit_SemiFinal1DatePicker.Checked = True
+                   Forms.Edit_Contest.ContestEdit_MenuSaveToolStripButton.PerformClick()
+                   ImportAll()
+                   Forms.Edit_Contest.ModeActionInitialize(1)
+                   Forms.Edit_Contest.ImportContestData("0")
+                   Assert.True(Forms.Edit_Contest.ContestEdit_SemiFinal1DatePicker.Checked)
+                   Assert.False(Forms.Edit_Contest.ContestEdit_SemiFinal2DatePicker.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PickedLogoIsSavedWhereTheEditorReadsIt()
         Data.Fresh()
         IO.Directory.CreateDirectory(IO.Path.Combine(Data.AppDir(), "Contests", "Logos"))

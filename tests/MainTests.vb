@@ -52,13 +52,15 @@ Public Class MainTests
         Dim e As Integer = Data.AddEntry("2019", "Netherlands", "Arcade", finalposition:=1)
         Dim video As Integer = Data.AddMultimedia("2019", "Netherlands", 2, "youtube|abc", 0)
         DoubleClickAction = 1
-        ShowPlaylistAfterAdd = False
+        ShowPlaylistAfterAdd = True
 
         UI.Run(Sub()
                    Forms.Main.CreateEntryPage(CStr(e))
                    Assert.NotEqual(IntPtr.Zero, Forms.Main.EntryMultimediaListView.Handle)
                    Forms.Main.EntryMultimediaListView.Items(0).Selected = True
                    GetType(Main).GetMethod("EntryMultimediaListView_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Main, {Nothing, EventArgs.Empty})
+                   Assert.Equal(1, Forms.Playlist.Playlists_PlaylistListView.Items.Count)
+                   Forms.Playlist.Close()
                End Sub)
 
         Assert.Equal(video, ES_Playlist.Single.Index)
@@ -106,6 +108,25 @@ Public Class MainTests
         Assert.Contains("Eurovision 2019", page)
         Assert.True(page.IndexOf("Arcade") < page.IndexOf("Soldi"))
         Assert.Contains("498", page)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedLyricsKeepTheirLinesWhateverTheLineEnd()
+        Data.Fresh()
+        Data.AddEntry("2019", "Netherlands", "Arcade", finalposition:=1)
+        Dim lyrics As String = IO.Path.Combine(Data.AppDir(), "Countries", "Netherlands", "2019.txt")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(lyrics))
+        IO.File.WriteAllText(lyrics, "Loving you" & vbLf & "was a losing game" & vbCrLf & "end")
+
+        UI.Run(Sub()
+                   Forms.PrintForm.Tag = "0"
+                   Forms.PrintForm.PrintWebBrowser.Tag = "0"
+                   Forms.PrintForm.SetOptions()
+                   Assert.True(Forms.PrintForm.PrintProcedureDone())
+               End Sub)
+
+        IO.File.Delete(lyrics)
+        Assert.Contains("Loving you<br>was a losing game<br>end", IO.File.ReadAllText(IO.Path.Combine(Data.AppDir(), "print.htm")))
     End Sub
 
 End Class

@@ -89,6 +89,27 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub UpdateListWithLinksOnlyIsSaved()
+        Data.Fresh()
+        AdminActions_AddMultimediaUpdateEntry(New MultimediaStructure With {.Year = "2019", .Country = "Netherlands", .Link = "youtube|abc", .Description = "Live", .Image = "", .Type = 2}, "add")
+        AdminActions_AddLinksUpdateEntry(New LinksStructure With {.Year = "2019", .Country = "Netherlands", .URL = "http://localhost/a", .Description = "A", .Image = ""}, "add")
+        ExportUpdateEntries()
+
+        UI.Run(Sub()
+                   Forms.AdminTools.Show()
+                   Forms.AdminTools.MultimediaUpdateListView.Items(0).Selected = True
+                   UI.WhenShown("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                   Forms.AdminTools.UserMenu_DeleteMultimediaToolStripButton.PerformClick()
+                   Forms.AdminTools.UserMenu_SaveUpdateFileToolStripButton.PerformClick()
+                   Forms.AdminTools.Close()
+               End Sub)
+
+        ImportUpdateEntries()
+        Assert.Empty(ES_MultimediaUpdate)
+        Assert.Single(ES_LinksUpdate)
+    End Sub
+
+    <Fact>
     Public Sub LanguagesAreListedByName()
         Data.Fresh()
         UI.Run(Sub()
