@@ -324,7 +324,11 @@ Public Class Main
                 If ShowPlaylistAfterAdd Then
                     Playlist.Show()
                     ' The type's button refills the filter and the playlist with that type.
-                    Call {Playlist.Playlist_ShowPicsToolStripButton, Playlist.Playlist_ShowMusicToolStripButton, Playlist.Playlist_ShowVideosToolStripButton}(ES_Multimedia(m).Type).PerformClick()
+                    Select Case ES_Multimedia(m).Type
+                        Case 0 : Playlist.Playlist_ShowPicsToolStripButton.PerformClick()
+                        Case 1 : Playlist.Playlist_ShowMusicToolStripButton.PerformClick()
+                        Case 2 : Playlist.Playlist_ShowVideosToolStripButton.PerformClick()
+                    End Select
                 End If
         End Select
     End Sub
