@@ -43,7 +43,7 @@ Partial Module ES5
         Dim BufferMinutes As String
         Dim BufferHours As String
         Dim BufferDays As String
-        If Seconds <= 0 Or Not IsNumeric(Seconds) Then Return "0 days"
+        If Not IsNumeric(Seconds) OrElse Seconds <= 0 Then Return "0 days"
         ' Fractional seconds are dropped here, so 59.9 is shown as 59.
         Seconds = Fix(Seconds)
         If Seconds >= 86400 Then

@@ -323,10 +323,13 @@ Partial Module ES5
             End Try
 
         Catch ex As Exception
+            ' The temporary file is closed, and the user told that the save did not happen.
             Try
+                writer.Close()
             Catch ex1 As Exception
 
             End Try
+            MsgBox(GetTranslationTranslatedTextFromID("@@errorsavebasic") & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
             Exit Sub
         End Try
     End Sub
@@ -402,10 +405,13 @@ Partial Module ES5
             End Try
 
         Catch ex As Exception
+            ' The temporary file is closed, and the user told that the save did not happen.
             Try
+                writer.Close()
             Catch ex1 As Exception
 
             End Try
+            MsgBox(GetTranslationTranslatedTextFromID("@@errorsavinguser") & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
             Exit Sub
         End Try
     End Sub

@@ -111,7 +111,7 @@ Partial Module ES5
 	Public Function LoadImageLocalOrWeb(ByVal imageurl As String) As Image
 		If imageurl.ToLower.StartsWith("http") Or imageurl.ToLower.StartsWith("www") Then
 			Try
-				Return New Bitmap(New IO.MemoryStream(New Net.WebClient().DownloadData(imageurl)))
+				Return New Bitmap(New IO.MemoryStream(New Net.WebClient().DownloadData(GetRealURL(imageurl))))
 			Catch ex As Exception
 				Return My.Resources.noimage1
 			End Try
@@ -208,11 +208,11 @@ Partial Module ES5
 		'and the resulted URL will be directly taken to a browser
 
 		If theurl.ToLower.StartsWith("http") Then
-			Return theurl.ToLower
+			Return theurl
 		ElseIf theurl.ToLower.StartsWith("www") Then
-			Return "http://" & theurl.ToLower
+			Return "http://" & theurl
 		Else
-			Return "http://www." & theurl.ToLower
+			Return "http://www." & theurl
 		End If
 	End Function
 
@@ -277,14 +277,12 @@ Partial Module ES5
 		End Select
 	End Function
 	''' <summary>
-	''' The stream is disposed before the image is returned, so no handle on the file is kept after
-	''' this call. A missing file gives the placeholder image.
+	''' The image reads its stream for its whole life, so it gets a copy of the file in memory, and
+	''' the file is closed before the image is returned. A missing file gives the placeholder image.
 	''' </summary>
 	Public Function LocalImageDiskFree(ByVal thefilename As String) As Image
 		If My.Computer.FileSystem.FileExists(thefilename) Then
-			Dim fs As New FileStream(thefilename, FileMode.Open, FileAccess.Read)
-			Dim toreturn As Image = Image.FromStream(fs)
-			fs.Dispose()
+			Dim toreturn As Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(thefilename)))
 			Return toreturn
 		Else
 			Return My.Resources.noimage1
@@ -418,11 +416,15 @@ Partial Module ES5
 		Dim commandline As String
 
 		If Dir(videofile) <> "" And videofile <> "" Then
-			' Program 0 opens the file with its associated program and is not inside a Try. Values
-			' other than 0 to 3 do nothing.
+			' Program 0 opens the file with its associated program. Values other than 0 to 3 do
+			' nothing.
 			Select Case DefaultVideoProgram
 				Case 0
-					Process.Start(videofile)
+					Try
+						Process.Start(videofile)
+					Catch ex As Exception
+						MsgBox(GetTranslationTranslatedTextFromID("@@unabletoplayvideo") & vbCrLf & ex.Message)
+					End Try
 				Case 1
 					If startfrom > 0 Then
 						commandline = " --start-time=" & startfrom.ToString
@@ -623,11 +625,15 @@ Partial Module ES5
 	End Function
 
 	Public Function GetYouTubeOnlyID(ByVal youtubeurl As String) As String
+		' An address without the scheme or "www.", or with https, is first put in the form that the
+		' prefixes below remove; parameters after the ID start with "?" or "&".
+		If youtubeurl.StartsWith("www.") Then youtubeurl = "http://" & youtubeurl
+		youtubeurl = youtubeurl.Replace("https://", "http://").Replace("http://youtube.com/", "http://www.youtube.com/")
 		youtubeurl = youtubeurl.Replace("http://www.youtube.com/embed/", "")
 		youtubeurl = youtubeurl.Replace("https://www.youtube.com/watch?v=", "")
 		youtubeurl = youtubeurl.Replace("http://www.youtube.com/watch?v=", "")
 
-		Dim s As String() = youtubeurl.Split("?")
+		Dim s As String() = youtubeurl.Split("?"c, "&"c)
 		Return s(0)
 	End Function
 

@@ -139,6 +139,8 @@ Partial Module ES5
         Catch ex As Exception
             Return ""
         End Try
+        ' The encoded text is all that is kept, so the images and the hidden box are released.
+        orig.Dispose() : resized.Dispose() : bm.Dispose() : picWorks.Dispose()
         Return theresult
 
 
@@ -157,7 +159,8 @@ Partial Module ES5
 
         Else
             Try
-                orig = New Bitmap(Image.FromFile(theimagelink))
+                ' Read through memory, so that the file is not held open.
+                orig = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(theimagelink)))
             Catch ex As Exception
                 Return ""
             End Try
@@ -194,6 +197,8 @@ Partial Module ES5
         Catch ex As Exception
             Return ""
         End Try
+        ' The encoded text is all that is kept, so the images and the hidden box are released.
+        orig.Dispose() : resized.Dispose() : bm.Dispose() : picWorks.Dispose()
         Return theresult
 
 

@@ -168,10 +168,9 @@ Partial Module ES5
         ' The font is kept as a FontConverter string; when the key is missing the default is Arial
         ' 10 italic.
         LyricsFont = DirectCast(StringToFont.ConvertFromString(GetString("Font", "FontSettings", "settings.ini", StringToFont.ConvertToString(New Font("Arial", 10, FontStyle.Italic)))), Font) 'it is ultra complicated but it makes sense most of the times
-        LyricsColor = Color.FromArgb(GetInteger("Font", "FontColor", "settings.ini", -1))
-        ' -1 is also the ARGB of opaque white, so a saved white colour is read back as black as
-        ' well.
-        If LyricsColor = Color.FromArgb(-1) Then LyricsColor = Color.Black 'default font color is black
+        LyricsColor = Color.FromArgb(GetInteger("Font", "FontColor", "settings.ini", 0))
+        ' 0 (transparent black) marks the missing key; -1, opaque white, is a colour that was saved.
+        If LyricsColor = Color.FromArgb(0) Then LyricsColor = Color.Black 'default font color is black
         MainSeparate = GetInteger("Appearance", "Separate", "settings.ini", 300)
 
         Version_Basic = GetString("Versions", "Basic", "settings.ini", "2019.01")
@@ -226,9 +225,10 @@ Partial Module ES5
         WriteINI("Update", "NewVersionUser", CInt(CheckNewVersionUser), "settings.ini")
         WriteINI("Versions", "Basic", Version_Basic, "settings.ini")
         WriteINI("Versions", "User", Version_User, "settings.ini")
-        ' Only the day is kept; the time is always written as 19:00 and read back as UTC. D2 pads
-        ' month and day, so 5 becomes 05.
-        WriteINI("Dates", "Final", NextContestDate.Year.ToString & "-" & NextContestDate.Month.ToString("D2") & "-" & NextContestDate.Day.ToString("D2") & "T19:00:00", "settings.ini")
+        ' Only the day is kept, taken in UTC as it was read, so the local zone does not move it; the
+        ' time is always written as 19:00 and read back as UTC. D2 pads month and day, so 5 becomes
+        ' 05.
+        WriteINI("Dates", "Final", NextContestDate.ToUniversalTime.Year.ToString & "-" & NextContestDate.ToUniversalTime.Month.ToString("D2") & "-" & NextContestDate.ToUniversalTime.Day.ToString("D2") & "T19:00:00", "settings.ini")
     End Sub
     Public Sub WriteAdminSettings()
         ' The folder is created first because writing a profile string can create a missing file
@@ -237,18 +237,17 @@ Partial Module ES5
         WriteINI("Versions", "App", VersionCheck(0), "Adminfiles\es5info.ini")
         WriteINI("Versions", "Basic", VersionCheck(1), "Adminfiles\es5info.ini")
         WriteINI("Versions", "User", VersionCheck(2), "Adminfiles\es5info.ini")
-        WriteINI("Dates", "Final", NextContestDate.Year.ToString & "-" & NextContestDate.Month.ToString("D2") & "-" & NextContestDate.Day.ToString("D2") & "T19:00:00", "Adminfiles\es5info.ini")
+        WriteINI("Dates", "Final", NextContestDate.ToUniversalTime.Year.ToString & "-" & NextContestDate.ToUniversalTime.Month.ToString("D2") & "-" & NextContestDate.ToUniversalTime.Day.ToString("D2") & "T19:00:00", "Adminfiles\es5info.ini")
     End Sub
 
     Public Function SplitURLDir(ByVal WhatURL As String) As String
-        ' CByte throws OverflowException when the last backslash sits past position 255. Without
-        ' any backslash the position is 0 and the directory part is "".
-        Dim Where As Byte = CByte(InStrRev(WhatURL, "\"))
+        ' Without any backslash the position is 0 and the directory part is "".
+        Dim Where As Integer = InStrRev(WhatURL, "\")
         ' The returned directory keeps its trailing backslash.
         Return Left(WhatURL, Where)
     End Function
     Public Function SplitURLFile(ByVal WhatURL As String) As String
-        Dim Where As Byte = CByte(InStrRev(WhatURL, "\"))
+        Dim Where As Integer = InStrRev(WhatURL, "\")
         ' With no backslash the whole string is returned as the file name.
         Return Right(WhatURL, Len(WhatURL) - Len(SplitURLDir(WhatURL)))
     End Function

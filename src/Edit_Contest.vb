@@ -31,7 +31,8 @@ Public Class Edit_Contest
 
             Catch eee As Exception
                 ' Assignments to the picture box come after the load, so a failure here leaves the
-                ' previous image and Tag in place.
+                ' previous image and Tag in place. The file is released all the same.
+                If NewFileStream IsNot Nothing Then NewFileStream.Dispose()
                 MsgBox(GetTranslationTranslatedTextFromID("@@operationfailed") & vbNewLine & eee.Message, MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
             End Try
         End If
@@ -447,12 +448,15 @@ Public Class Edit_Contest
             ' The dropped text is passed as the last argument, where the Add button passes "".
             ListsActions_AddPicture(ContestEdit_PicturesListview, "contest", ContestEdit_YearText.Text, e.Data.GetData("Text").ToString)
             Me.Cursor = Cursors.Default
+        ElseIf e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            ' Of several files dropped from the file manager, the first is taken.
+            ListsActions_AddPicture(ContestEdit_PicturesListview, "contest", ContestEdit_YearText.Text, e.Data.GetData(DataFormats.FileDrop)(0))
         End If
     End Sub
 
     Private Sub ContestEdit_PicturesListview_DragEnter(sender As Object, e As DragEventArgs) Handles ContestEdit_PicturesListview.DragEnter
-        ' Copy is offered for file or HTML data, but the DragDrop handler reads only the Text
-        ' format, so the two handlers have to be changed together.
+        ' Copy is offered for file or HTML data; the DragDrop handler reads the Text of an HTML
+        ' drop, or else the first dropped file, so the two handlers have to be changed together.
         If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
             e.Effect = DragDropEffects.Copy
         Else
@@ -540,7 +544,7 @@ Public Class Edit_Contest
     End Sub
 
     Private Sub ContestEdit_MusicListview_DragDrop(sender As Object, e As DragEventArgs) Handles ContestEdit_MusicListview.DragDrop
-        If e.Data.GetDataPresent(DataFormats.Text) Then
+        If e.Data.GetDataPresent(DataFormats.Text) Or e.Data.GetDataPresent(DataFormats.FileDrop) Then
             Me.Cursor = Cursors.WaitCursor
 
             ' Music drops open Edit_Multimedia with 1, and video drops with 2. These are the same
@@ -549,7 +553,8 @@ Public Class Edit_Contest
             Edit_Multimedia.ModeActionInitialize(1)
             Edit_Multimedia.MultimediaEdit_UsefulFieldsListBox.Items.Add("contest")
             Edit_Multimedia.MultimediaEdit_UsefulFieldsListBox.Items.Add(ContestEdit_YearText.Text)
-            Edit_Multimedia.MultimediaEdit_FilenameText.Text = e.Data.GetData("Text").ToString
+            ' The Text of an HTML drop, or else the first file dropped from the file manager.
+            Edit_Multimedia.MultimediaEdit_FilenameText.Text = If(e.Data.GetDataPresent(DataFormats.Text), e.Data.GetData("Text"), e.Data.GetData(DataFormats.FileDrop)(0)).ToString
             Edit_Multimedia.MultimediaEdit_FilenameText.Focus()
 
             ' The wait cursor is reset before the modal dialog opens, so it is not shown while the
@@ -590,13 +595,14 @@ Public Class Edit_Contest
     End Sub
 
     Private Sub ContestEdit_VideosListview_DragDrop(sender As Object, e As DragEventArgs) Handles ContestEdit_VideosListview.DragDrop
-        If e.Data.GetDataPresent(DataFormats.Text) Then
+        If e.Data.GetDataPresent(DataFormats.Text) Or e.Data.GetDataPresent(DataFormats.FileDrop) Then
             Me.Cursor = Cursors.WaitCursor
 
             Edit_Multimedia.ModeActionInitialize(2)
             Edit_Multimedia.MultimediaEdit_UsefulFieldsListBox.Items.Add("contest")
             Edit_Multimedia.MultimediaEdit_UsefulFieldsListBox.Items.Add(ContestEdit_YearText.Text)
-            Edit_Multimedia.MultimediaEdit_FilenameText.Text = e.Data.GetData("Text").ToString
+            ' The Text of an HTML drop, or else the first file dropped from the file manager.
+            Edit_Multimedia.MultimediaEdit_FilenameText.Text = If(e.Data.GetDataPresent(DataFormats.Text), e.Data.GetData("Text"), e.Data.GetData(DataFormats.FileDrop)(0)).ToString
             Edit_Multimedia.MultimediaEdit_FilenameText.Focus()
 
             Me.Cursor = Cursors.Default

@@ -81,10 +81,10 @@ Partial Public Class Edit_Entry
             ' Video columns share 30 + 50 + 15 = 95% of the width, with the third column hidden.
             .Columns(3).Width = CInt(.Width * 0.15)
         End With
-        ' Builds five star images above the rating track bar. Each call replaces the five
-        ' PictureBoxes of the previous call in the group box.
+        ' Builds five star images above the rating track bar. Each call disposes the five
+        ' PictureBoxes of the previous call, which takes them out of the group box.
         For i As Byte = 0 To 4 Step 1
-            If StarPics(i) IsNot Nothing Then EntryEdit_RateGroupBox.Controls.Remove(StarPics(i))
+            If StarPics(i) IsNot Nothing Then StarPics(i).Dispose()
             StarPics(i) = New PictureBox
             StarPics(i).Image = StarPicture.Image
             StarPics(i).SizeMode = PictureBoxSizeMode.AutoSize

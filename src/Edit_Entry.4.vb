@@ -134,6 +134,12 @@ Partial Public Class Edit_Entry
             Return True
         End If
 
+        ' The country names the entry's lyrics folder, links and media, so it is required too.
+        If EntryEdit_CountriesComboBox.SelectedItem Is Nothing Then
+            MsgBox(GetTranslationTranslatedTextFromID("@@chooseavalidcountry"), MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
+            Return True
+        End If
+
         ' The semifinal number is demanded only for years after 2007. Earlier years may keep the
         ' combo empty, which saves as semifinal 0.
         If EntryEdit_SemifinalCheckBox.Checked And EntryEdit_Semifinal_NumberComboBox.SelectedIndex = -1 Then

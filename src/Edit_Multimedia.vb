@@ -187,18 +187,18 @@ Public Class Edit_Multimedia
                 ' search. Music mode has no case, so the button does nothing there.
                 Select Case (MultimediaEdit_UsefulFieldsListBox.Items.Count - 1)
                     Case 0
-                        OpenProgram_LocalOrWeb("https://www.google.com/search?q=eurovision+" & MultimediaEdit_UsefulFieldsListBox.Items(0) & "&tbm=isch")
+                        OpenProgram_LocalOrWeb("https://www.google.com/search?q=eurovision+" & Uri.EscapeDataString(MultimediaEdit_UsefulFieldsListBox.Items(0)) & "&tbm=isch")
                     Case 1
-                        OpenProgram_LocalOrWeb("https://www.google.com/search?q=eurovision+" & MultimediaEdit_UsefulFieldsListBox.Items(0) & "+" & MultimediaEdit_UsefulFieldsListBox.Items(1) & "&tbm=isch")
+                        OpenProgram_LocalOrWeb("https://www.google.com/search?q=eurovision+" & Uri.EscapeDataString(MultimediaEdit_UsefulFieldsListBox.Items(0)) & "+" & Uri.EscapeDataString(MultimediaEdit_UsefulFieldsListBox.Items(1)) & "&tbm=isch")
                     Case Else
                         OpenProgram_LocalOrWeb("https://www.google.com/search?q=eurovision&tbm=isch")
                 End Select
             Case 2 'Videos
                 Select Case (MultimediaEdit_UsefulFieldsListBox.Items.Count - 1)
                     Case 0
-                        OpenProgram_LocalOrWeb("https://www.youtube.com/results?search_type=search_videos&search_query=eurovision+" & MultimediaEdit_UsefulFieldsListBox.Items(0) & "&search_sort=relevance")
+                        OpenProgram_LocalOrWeb("https://www.youtube.com/results?search_type=search_videos&search_query=eurovision+" & Uri.EscapeDataString(MultimediaEdit_UsefulFieldsListBox.Items(0)) & "&search_sort=relevance")
                     Case 1
-                        OpenProgram_LocalOrWeb("https://www.youtube.com/results?search_type=search_videos&search_query=eurovision+" & MultimediaEdit_UsefulFieldsListBox.Items(0) & "+" & MultimediaEdit_UsefulFieldsListBox.Items(1) & "&search_sort=relevance")
+                        OpenProgram_LocalOrWeb("https://www.youtube.com/results?search_type=search_videos&search_query=eurovision+" & Uri.EscapeDataString(MultimediaEdit_UsefulFieldsListBox.Items(0)) & "+" & Uri.EscapeDataString(MultimediaEdit_UsefulFieldsListBox.Items(1)) & "&search_sort=relevance")
                     Case Else
                         OpenProgram_LocalOrWeb("https://www.youtube.com/results?search_type=search_videos&search_query=eurovision&search_sort=relevance")
 

@@ -355,10 +355,13 @@ Public Class Edit_Name
     End Sub
 
     ''' <summary>
-    ''' Returns to view mode only. Text typed into the boxes is replaced the next time Edit runs
-    ''' FillEditFields.
+    ''' Returns to view mode. The description and the picture are edited in the view's own
+    ''' controls, so they are read back from the saved person (a new one gets none). Text typed
+    ''' into the boxes is replaced the next time Edit runs FillEditFields.
     ''' </summary>
     Private Sub NameEdit_MenuCancelToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameEdit_MenuCancelToolStripButton.Click
+        NameEdit_DescriptionRichTextBox.Clear()
+        Call ImportNameData(GetNameIndexByID(NameEdit_IDLabel.Text))
         Call ActivateEdit(False)
     End Sub
 
@@ -411,6 +414,10 @@ Public Class Edit_Name
             ' The dropped text becomes the Tag so that Save re-encodes the new picture.
             NameEdit_PreviewPictureBox.Tag = e.Data.GetData("Text").ToString
             Me.Cursor = Cursors.Default
+        ElseIf e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            ' Of several files dropped from the file manager, the first is taken.
+            NameEdit_PreviewPictureBox.Image = LoadImageLocalOrWeb(e.Data.GetData(DataFormats.FileDrop)(0))
+            NameEdit_PreviewPictureBox.Tag = e.Data.GetData(DataFormats.FileDrop)(0)
         End If
     End Sub
 

@@ -139,7 +139,8 @@ Public Class Edit_Scoresheet_Insert
                 .Year = Me.ScoresheetInsert_MenuYearToolStripLabel.Text
                 .CountryGive = Me.ScoresheetInsert_CountryGComboBox.Text
                 .CountryReceive = Me.ScoresheetInsert_CountryRTextBox.Text
-                ' This runs only after CheckErrors has passed, so the text is numeric here.
+                ' This runs only after CheckErrors has passed, so the text is a number from 0 to 255
+                ' here.
                 .Points = CByte(Me.ScoresheetInsert_PointsComboBox.Text)
                 If Me.ScoresheetInsert_OptionsParticipationSemiRadioButton.Checked Then
                     .Participation = 0
@@ -185,7 +186,8 @@ Public Class Edit_Scoresheet_Insert
             Return False
         End If
 
-        If Not IsNumeric(Me.ScoresheetInsert_PointsComboBox.Text) Then
+        ' The points are stored as a Byte, so a number outside 0 to 255 is refused too.
+        If Not IsNumeric(Me.ScoresheetInsert_PointsComboBox.Text) OrElse CDbl(Me.ScoresheetInsert_PointsComboBox.Text) < 0 OrElse CDbl(Me.ScoresheetInsert_PointsComboBox.Text) > 255 Then
             MsgBox(GetTranslationTranslatedTextFromID("@@choosevalidvotenumber"), MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
             Return False
         End If

@@ -101,25 +101,26 @@ Public Class Options
         With Options_SetingLinksDataGridView
             .Rows.Clear()
             If My.Computer.FileSystem.FileExists(ESDirectoryPath() & "links.xml") Then
-                Dim x As New Xml.XmlTextReader(ESDirectoryPath() & "links.xml")
-                ' With no resolver, external entities and DTDs referenced by the file are not
-                ' fetched.
-                x.XmlResolver = Nothing
-                While x.Read
-                    If x.NodeType = Xml.XmlNodeType.Element Then
-                        ' Every element that has attributes becomes a row. The root element is
-                        ' written without attributes and is skipped.
-                        If x.AttributeCount > 0 Then
-                            x.MoveToAttribute("Name")
-                            .Rows.Add(x.Value)
-                            x.MoveToAttribute("URL")
-                            ' Count - 2 addresses the row just added, since the new-entry row
-                            ' stays last. After the first Add, Count is 2 and the index is 0.
-                            .Item(1, .Rows.Count - 2).Value = x.Value
+                ' Using closes the file even when it cannot be read.
+                Using x As New Xml.XmlTextReader(ESDirectoryPath() & "links.xml")
+                    ' With no resolver, external entities and DTDs referenced by the file are not
+                    ' fetched.
+                    x.XmlResolver = Nothing
+                    While x.Read
+                        If x.NodeType = Xml.XmlNodeType.Element Then
+                            ' Every element that has attributes becomes a row. The root element is
+                            ' written without attributes and is skipped.
+                            If x.AttributeCount > 0 Then
+                                x.MoveToAttribute("Name")
+                                .Rows.Add(x.Value)
+                                x.MoveToAttribute("URL")
+                                ' Count - 2 addresses the row just added, since the new-entry row
+                                ' stays last. After the first Add, Count is 2 and the index is 0.
+                                .Item(1, .Rows.Count - 2).Value = x.Value
+                            End If
                         End If
-                    End If
-                End While
-                x.Close()
+                    End While
+                End Using
             End If
         End With
     End Sub
@@ -312,7 +313,8 @@ Public Class Options
                         If (.Item(0, i).Value = "" And .Item(1, i).Value <> "") Or (.Item(1, i).Value = "" And .Item(0, i).Value <> "") Then
                             MsgBox(GetTranslationTranslatedTextFromID("@@linksbothfields"), MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
                             Return True
-                        ElseIf Not .Item(1, i).Value.ToString.Contains("www") Then
+                        ElseIf .Item(1, i).Value <> "" AndAlso Not .Item(1, i).Value.ToString.Contains("www") Then
+                            ' A row left with both cells empty passes here; LinksWrite skips it.
                             MsgBox(GetTranslationTranslatedTextFromID("@@linksbothfields"), MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
                             Return True
                         End If

@@ -147,11 +147,14 @@ Public Class PrintForm
                 ' header table and the information table inherit the chosen font from it.
                 Line = Line & "<font face=""" & Font & """>"
                 Line = Line & "<table>" & vbNewLine
-                Line = Line & "<tr> " & vbNewLine
-                Line = Line & "<td width=""46%""><div align=""center""><img src=""file://" & ESDirectoryPath() & "flags\L\" & ES_Entries(I).Country & ".gif"" width=""160"" height=""102""></div></td>" & vbNewLine
-                Line = Line & "<td width=""9%""><div align=""center""></div></td>" & vbNewLine
-                Line = Line & "<td width=""46%""><div align=""center""><img src=""file://" & ESDirectoryPath() & "contests\logos\" & ES_Entries(I).Year & ".jpg"" width=""160"" height=""102""></div></td>" & vbNewLine
-                Line = Line & "</tr>" & vbNewLine
+                ' The row of the flag and the logo is written only with the images option.
+                If OptImagesCheckBox.Checked = True Then
+                    Line = Line & "<tr> " & vbNewLine
+                    Line = Line & "<td width=""46%""><div align=""center""><img src=""file://" & ESDirectoryPath() & "flags\L\" & ES_Entries(I).Country & ".gif"" width=""160"" height=""102""></div></td>" & vbNewLine
+                    Line = Line & "<td width=""9%""><div align=""center""></div></td>" & vbNewLine
+                    Line = Line & "<td width=""46%""><div align=""center""><img src=""file://" & ESDirectoryPath() & "contests\logos\" & ES_Entries(I).Year & ".jpg"" width=""160"" height=""102""></div></td>" & vbNewLine
+                    Line = Line & "</tr>" & vbNewLine
+                End If
                 Line = Line & "<tr>" & vbNewLine
                 Line = Line & "<td><div align=""center"">" & vbNewLine
                 Line = Line & "<h2>" & ES_Entries(I).Country & "</h2>" & vbNewLine

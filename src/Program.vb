@@ -598,8 +598,8 @@ Partial Module ES5
                                 readerES5.MoveToAttribute("StartFrom")
                                 .StartFrom = ConvertToInteger(readerES5.Value)
                                 ' Image is the only optional attribute here and is read when more
-                                ' than six are present.
-                                If readerES5.AttributeCount > 6 Then
+                                ' than the seven above are present.
+                                If readerES5.AttributeCount > 7 Then
                                     readerES5.MoveToAttribute("Image")
                                     .Image = readerES5.Value
                                 Else

@@ -490,11 +490,10 @@ Public Class SearchData
                                     If myloopresult And IsSearchLineTrue(i, SearchData_CriteriaListView.Items(lineindex).SubItems(1).Text, SearchData_CriteriaListView.Items(lineindex).SubItems(2).Text, SearchData_CriteriaListView.Items(lineindex).SubItems(3).Text) Then
                                         myloopresult = True
                                     Else
+                                        ' A failed AND does not end the loop: with rows A, AND B,
+                                        ' OR C, an entry where A is true, B false and C true is
+                                        ' found through C.
                                         myloopresult = False
-                                        ' A failed AND ends the loop for this entry, so later OR
-                                        ' rows are never evaluated. With rows A, AND B, OR C, an
-                                        ' entry where A is true, B false and C true is left out.
-                                        Exit For
                                     End If
                                 Case GetTranslationTranslatedTextFromID("@@or").ToUpper
                                     If myloopresult Or IsSearchLineTrue(i, SearchData_CriteriaListView.Items(lineindex).SubItems(1).Text, SearchData_CriteriaListView.Items(lineindex).SubItems(2).Text, SearchData_CriteriaListView.Items(lineindex).SubItems(3).Text) Then

@@ -58,6 +58,32 @@ Public Class DialogTests
         Assert.Equal("Marco", ES_Names.Single.FirstName)
     End Sub
 
+    <Fact>
+    Public Sub CancelledEditKeepsTheSavedDescriptionAndADroppedFileIsTaken()
+        Data.Fresh()
+        ES_Names.Add(New SyntelestisNameStructure With {.ID = "7", .Surname = "Laurence", .FirstName = "Duncan", .Image = "", .InfoText = "Singer", .OfficialURL = "", .FacebookURL = "", .TwitterURL = "", .InstagramURL = ""})
+        Dim picture As String = IO.Path.Combine(Data.AppDir(), "dropped.png")
+        Call New Bitmap(30, 20).Save(picture, Imaging.ImageFormat.Png)
+
+        UI.Run(Sub()
+                   With Forms.Edit_Name
+                       .ClearAll()
+                       .ImportNameData(0)
+                       .NameEdit_MenuEditToolStripButton.PerformClick()
+                       .NameEdit_DescriptionRichTextBox.Text = "Changed"
+                       .NameEdit_MenuCancelToolStripButton.PerformClick()
+                       Assert.Equal("Singer", .NameEdit_DescriptionRichTextBox.Text)
+
+                       .NameEdit_MenuEditToolStripButton.PerformClick()
+                       GetType(Edit_Name).GetMethod("NameEdit_ImageURLTextBox_DragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Edit_Name,
+                           {Nothing, New DragEventArgs(New DataObject(DataFormats.FileDrop, {picture}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                       Assert.Equal(picture, .NameEdit_PreviewPictureBox.Tag)
+                       Assert.Equal(30, .NameEdit_PreviewPictureBox.Image.Width)
+                   End With
+               End Sub)
+        IO.File.Delete(picture)
+    End Sub
+
     ''' <summary>
     ''' Enters a vote in Edit_Scoresheet_Insert as the user does, and saves it.
     ''' </summary>

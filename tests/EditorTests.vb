@@ -33,6 +33,35 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub WebAddressesAreReadAsTyped()
+        Assert.Equal("https://www.youtube.com/watch?v=R3D-r4ogr7s", GetRealURL("https://www.youtube.com/watch?v=R3D-r4ogr7s"))
+        Assert.Equal("http://www.example.org/Page", GetRealURL("www.example.org/Page"))
+        For Each address As String In {"https://youtube.com/watch?v=R3D-r4ogr7s", "https://www.youtube.com/embed/R3D-r4ogr7s", "http://www.youtube.com/watch?v=R3D-r4ogr7s&t=90s"}
+            Assert.Equal("youtube|R3D-r4ogr7s", ConvertMultimediaURLToDatastring(address))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EntryWithoutCountryIsRefused()
+        Data.Fresh()
+        Data.AddCountry("Netherlands")
+        UI.Messages.Clear()
+
+        UI.Run(Sub()
+                   With Forms.Edit_Entry
+                       .ModeActionInitialize(0)
+                       .EntryEdit_YearTextBox.Text = "2019"
+                       .EntryEdit_SongTitleTextBox.Text = "Arcade"
+                       .EntryEdit_FinalCheckBox.Checked = True
+                       .EntryEdit_MenuSaveToolStripButton.PerformClick()
+                   End With
+               End Sub)
+
+        Assert.Equal({"Error"}, UI.Messages)
+        Assert.Empty(ES_Entries)
+    End Sub
+
+    <Fact>
     Public Sub NewContestSavesWithoutALogoAndReportsOK()
         Data.Fresh()
         UI.Messages.Clear()

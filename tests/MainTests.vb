@@ -129,4 +129,22 @@ Public Class MainTests
         Assert.Contains("Loving you<br>was a losing game<br>end", IO.File.ReadAllText(IO.Path.Combine(Data.AppDir(), "print.htm")))
     End Sub
 
+    <Fact>
+    Public Sub PrintedEntryLeavesOutImagesWhenAsked()
+        Data.Fresh()
+        Data.AddEntry("2019", "Netherlands", "Arcade", finalposition:=1)
+
+        UI.Run(Sub()
+                   Forms.PrintForm.Tag = "0"
+                   Forms.PrintForm.PrintWebBrowser.Tag = "0"
+                   Forms.PrintForm.SetOptions()
+                   Forms.PrintForm.OptImagesCheckBox.Checked = False
+                   Assert.True(Forms.PrintForm.PrintProcedureDone())
+               End Sub)
+
+        Dim page As String = IO.File.ReadAllText(IO.Path.Combine(Data.AppDir(), "print.htm"))
+        Assert.Contains("Arcade", page)
+        Assert.DoesNotContain("<img", page)
+    End Sub
+
 End Class

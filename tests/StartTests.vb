@@ -28,6 +28,20 @@ Public Class StartTests
         Assert.Equal(Color.Red.ToArgb, LyricsColor.ToArgb)
         Assert.Equal(New Date(2027, 5, 15), NextContestDate.Date)
         Assert.Contains("CountdownClockActive=0", IO.File.ReadAllText(IO.Path.Combine(Data.AppDir(), "settings.ini")))
+
+        ' East of UTC the stored 19:00 UTC falls on the next local day; a save keeps the stored day.
+        Dim zone As String = Environment.GetEnvironmentVariable("TZ")
+        Environment.SetEnvironmentVariable("TZ", "Asia/Karachi")
+        TimeZoneInfo.ClearCachedData()
+        Try
+            ReadEuroSettings()
+            WriteEuroSettings()
+            ReadEuroSettings()
+            Assert.Equal(New Date(2027, 5, 15, 19, 0, 0), NextContestDate.ToUniversalTime)
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+        End Try
     End Sub
 
     <Fact>
@@ -60,6 +74,22 @@ Public Class StartTests
         Assert.Equal(30, ES_Multimedia.Single.StartFrom)
         Assert.Equal("http://www.example.org", ES_Links.Single.URL)
         Assert.Equal(12, ES_Scoresheets.Single.Points)
+    End Sub
+
+    <Fact>
+    Public Sub FailedSaveIsReported()
+        Data.Fresh()
+        Dim blocked As String = IO.Path.Combine(Data.AppDir(), "data.es5.tmp")
+        IO.Directory.CreateDirectory(blocked)
+        UI.Messages.Clear()
+
+        Try
+            UI.Run(Sub() ExportAll())
+        Finally
+            IO.Directory.Delete(blocked)
+        End Try
+
+        Assert.Equal({"Error"}, UI.Messages)
     End Sub
 
     <Fact>

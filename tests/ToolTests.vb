@@ -22,6 +22,29 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub VoteOutsideAByteIsRefused()
+        Data.Fresh()
+        Data.AddCountry("Italy")
+        UI.Messages.Clear()
+
+        UI.Run(Sub()
+                   With Forms.Edit_Scoresheet_Insert
+                       .ClearAll()
+                       .ScoresheetInsert_MenuYearToolStripLabel.Text = "2019"
+                       .ScoresheetInsert_CountryRTextBox.Text = "Netherlands"
+                       .ScoresheetInsert_CountryGComboBox.SelectedItem = "Italy"
+                       .ScoresheetInsert_PointsComboBox.Text = "300"
+                       .ScoresheetInsert_OptionsParticipationFinalRadioButton.Checked = True
+                       .ScoresheetInsert_OptionsTypeJuryRadioButton.Checked = True
+                       .ScoresheetInsert_MenuSaveToolStripButton.PerformClick()
+                   End With
+               End Sub)
+
+        Assert.Equal({"Error"}, UI.Messages)
+        Assert.Empty(ES_Scoresheets)
+    End Sub
+
+    <Fact>
     Public Sub OptionsSaveWritesSettingsAndLinks()
         Data.Fresh()
         Dim folder As String = Data.AppDir()
@@ -32,6 +55,8 @@ Public Class ToolTests
                    Forms.Options.Options_SettingDefMusicTextbox.Text = folder
                    Forms.Options.Options_SettingDefVideoTextbox.Text = folder
                    Forms.Options.Options_SettingClockCheckBox.Checked = False
+                   ' A row left empty is skipped, not refused.
+                   Forms.Options.Options_SetingLinksDataGridView.Rows.Add()
                    Forms.Options.Options_SetingLinksDataGridView.Rows.Add("Eurovision", "www.eurovision.tv")
                    Forms.Options.Options_MenuOKToolStripButton.PerformClick()
                    Forms.Options.Close()
@@ -63,6 +88,33 @@ Public Class ToolTests
                        .SearchData_CriteriaAddAsAndToolStripButton.PerformClick()
                        .SearchData_SearchButton.PerformClick()
                        Assert.Equal("Arcade", .SearchData_ResultsListView.Items.Cast(Of ListViewItem).Single.SubItems(2).Text)
+                       .Close()
+                   End With
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AndThenOrIsReadLeftToRight()
+        Data.Fresh()
+        Data.AddEntry("2019", "Netherlands", "Arcade", finalposition:=1)
+        Data.AddEntry("2019", "Italy", "Soldi", finalposition:=2)
+
+        UI.Run(Sub()
+                   With Forms.SearchData
+                       .ClearAll()
+                       .Show()
+                       Dim criterion = Sub(field As String, value As String, button As ToolStripButton)
+                                           .SearchData_CriteriaFieldList.SelectedItem = GetTranslationTranslatedTextFromID(field)
+                                           .SearchData_CriteriaComparisonList.SelectedItem = GetTranslationTranslatedTextFromID("@@comparisonvalues_equals")
+                                           .SearchData_CriteriaValueList.Text = value
+                                           button.PerformClick()
+                                       End Sub
+                       ' (Italy AND Arcade) OR Soldi: only Soldi.
+                       criterion("@@country", "Italy", .SearchData_CriteriaAddAsAndToolStripButton)
+                       criterion("@@songtitle", "Arcade", .SearchData_CriteriaAddAsAndToolStripButton)
+                       criterion("@@songtitle", "Soldi", .SearchData_CriteriaAddAsOrToolStripButton)
+                       .SearchData_SearchButton.PerformClick()
+                       Assert.Equal("Soldi", .SearchData_ResultsListView.Items.Cast(Of ListViewItem).Single.SubItems(2).Text)
                        .Close()
                    End With
                End Sub)
@@ -107,6 +159,26 @@ Public Class ToolTests
         ImportUpdateEntries()
         Assert.Empty(ES_MultimediaUpdate)
         Assert.Single(ES_LinksUpdate)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateEntryWithoutImageReadsEmptyAndAFailedSaveIsReported()
+        Data.Fresh()
+        IO.Directory.CreateDirectory(IO.Path.Combine(Data.AppDir(), "Adminfiles"))
+        IO.File.WriteAllText(IO.Path.Combine(Data.AppDir(), "Adminfiles", "userupdate.es5"),
+            "<ES5UserUpdate><MultimediaUpdate Year=""2019"" Country=""Italy"" Action=""add"" Type=""2"" Link=""youtube|abc"" Description=""Live"" StartFrom=""30"" /></ES5UserUpdate>")
+        ImportUpdateEntries()
+        Assert.Equal("", ES_MultimediaUpdate.Single.Image)
+
+        Dim blocked As String = IO.Path.Combine(Data.AppDir(), "userupdate.tmp")
+        IO.Directory.CreateDirectory(blocked)
+        UI.Messages.Clear()
+        Try
+            UI.Run(Sub() ExportUpdateEntries())
+        Finally
+            IO.Directory.Delete(blocked)
+        End Try
+        Assert.Equal({"Error"}, UI.Messages)
     End Sub
 
     <Fact>
