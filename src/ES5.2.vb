@@ -16,28 +16,32 @@ Partial Module ES5
         ' chosen language is matched against. Without it the application ends.
         If My.Computer.FileSystem.FileExists(ESDirectoryPath() & "langs\English.e5l") Then
             reader = New XmlTextReader(ESDirectoryPath() & "langs\English.e5l") With {.XmlResolver = Nothing}
-            While reader.Read
-                If reader.NodeType = XmlNodeType.Element Then
-                    If reader.Name = "Header" Then
-                        If reader.AttributeCount > 0 Then
-                            reader.MoveToAttribute("Version")
-                            EnglishTranslationVersion = reader.Value
+            ' Each file read here is closed in Finally, also when reading it throws.
+            Try
+                While reader.Read
+                    If reader.NodeType = XmlNodeType.Element Then
+                        If reader.Name = "Header" Then
+                            If reader.AttributeCount > 0 Then
+                                reader.MoveToAttribute("Version")
+                                EnglishTranslationVersion = reader.Value
+                            End If
+                        End If
+                        If reader.Name = "Line" Then
+                            If reader.AttributeCount > 0 Then
+                                Dim mytranslation As New TranslationStructure
+                                With mytranslation
+                                    reader.MoveToAttribute("ID") : .ID = reader.Value
+                                    reader.MoveToAttribute("Text") : .OriginalText = reader.Value
+                                    .TranslatedText = ""
+                                End With
+                                TranslationList.Add(mytranslation)
+                            End If
                         End If
                     End If
-                    If reader.Name = "Line" Then
-                        If reader.AttributeCount > 0 Then
-                            Dim mytranslation As New TranslationStructure
-                            With mytranslation
-                                reader.MoveToAttribute("ID") : .ID = reader.Value
-                                reader.MoveToAttribute("Text") : .OriginalText = reader.Value
-                                .TranslatedText = ""
-                            End With
-                            TranslationList.Add(mytranslation)
-                        End If
-                    End If
-                End If
-            End While
-            reader.Close()
+                End While
+            Finally
+                reader.Close()
+            End Try
         Else
             MsgBox("English translation file not found. Please reinstall application", MsgBoxStyle.Critical, "Error")
             End
@@ -47,29 +51,32 @@ Partial Module ES5
         If languagename <> "English" Then
             If My.Computer.FileSystem.FileExists(ESDirectoryPath() & "langs\" & languagename & ".e5l") Then
                 reader = New XmlTextReader(ESDirectoryPath() & "langs\" & languagename & ".e5l") With {.XmlResolver = Nothing}
-                While reader.Read
-                    If reader.NodeType = XmlNodeType.Element Then
-                        If reader.Name = "Header" Then
-                            If reader.AttributeCount > 0 Then
-                                reader.MoveToAttribute("Creator") : TranslationCreator = reader.Value
-                                reader.MoveToAttribute("Flag") : TranslationFlag = reader.Value
+                Try
+                    While reader.Read
+                        If reader.NodeType = XmlNodeType.Element Then
+                            If reader.Name = "Header" Then
+                                If reader.AttributeCount > 0 Then
+                                    reader.MoveToAttribute("Creator") : TranslationCreator = reader.Value
+                                    reader.MoveToAttribute("Flag") : TranslationFlag = reader.Value
+                                End If
+                            End If
+                            If reader.Name = "Line" Then
+                                If reader.AttributeCount > 0 Then
+                                    Dim mid As String
+                                    Dim mtx As String
+                                    reader.MoveToAttribute("ID") : mid = reader.Value
+                                    reader.MoveToAttribute("Text") : mtx = reader.Value
+                                    ' The English file was read first and holds every ID, so a
+                                    ' translated line only fills in the text of an entry that already
+                                    ' exists; IDs decide placement, not file order.
+                                    TranslationList(GetTranslationIndexByID(mid)).TranslatedText = mtx
+                                End If
                             End If
                         End If
-                        If reader.Name = "Line" Then
-                            If reader.AttributeCount > 0 Then
-                                Dim mid As String
-                                Dim mtx As String
-                                reader.MoveToAttribute("ID") : mid = reader.Value
-                                reader.MoveToAttribute("Text") : mtx = reader.Value
-                                ' The English file was read first and holds every ID, so a
-                                ' translated line only fills in the text of an entry that already
-                                ' exists; IDs decide placement, not file order.
-                                TranslationList(GetTranslationIndexByID(mid)).TranslatedText = mtx
-                            End If
-                        End If
-                    End If
-                End While
-                reader.Close()
+                    End While
+                Finally
+                    reader.Close()
+                End Try
             Else
                 MsgBox(languagename & " translation file not found. Default language set to English", MsgBoxStyle.Critical, "Error")
             End If

@@ -68,7 +68,12 @@ Partial Module ES5
 				Dim request As System.Net.WebRequest = Net.WebRequest.Create(favIconURL)
 
 				Dim theresponse As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
-				Dim thestream As IO.Stream = theresponse.GetResponseStream()
+				' The icon is copied into memory, which the image keeps, and the response is closed.
+				Dim thestream As New IO.MemoryStream
+				Using theresponse
+					theresponse.GetResponseStream().CopyTo(thestream)
+				End Using
+				thestream.Position = 0
 
 				Return Image.FromStream(thestream)
 			Catch ex As Exception

@@ -573,22 +573,27 @@ Partial Module ES5
             ' No resolver is set, so external references in the language file are not fetched
             ' while reading.
             e5ltxtReader.XmlResolver = Nothing
-            While e5ltxtReader.Read
-                If e5ltxtReader.NodeType = XmlNodeType.Element Then
-                    ' Only the first Header element is read. Reading stops there without scanning
-                    ' the rest of the file.
-                    If e5ltxtReader.Name = "Header" Then
-                        If e5ltxtReader.AttributeCount > 0 Then
-                            e5ltxtReader.MoveToAttribute("Creator")
-                            creator = e5ltxtReader.Value
-                            e5ltxtReader.MoveToAttribute("Flag")
-                            flag = e5ltxtReader.Value
+            Try
+                While e5ltxtReader.Read
+                    If e5ltxtReader.NodeType = XmlNodeType.Element Then
+                        ' Only the first Header element is read. Reading stops there without scanning
+                        ' the rest of the file.
+                        If e5ltxtReader.Name = "Header" Then
+                            If e5ltxtReader.AttributeCount > 0 Then
+                                e5ltxtReader.MoveToAttribute("Creator")
+                                creator = e5ltxtReader.Value
+                                e5ltxtReader.MoveToAttribute("Flag")
+                                flag = e5ltxtReader.Value
+                            End If
+                            Exit While
                         End If
-                        Exit While
                     End If
-                End If
-            End While
-            e5ltxtReader.Close()
+                End While
+            Catch ex As XmlException
+                ' A file that cannot be read is listed all the same, without its creator and flag.
+            Finally
+                e5ltxtReader.Close()
+            End Try
         End If
     End Sub
 

@@ -455,9 +455,10 @@ Public Class Edit_Contest
     End Sub
 
     Private Sub ContestEdit_PicturesListview_DragEnter(sender As Object, e As DragEventArgs) Handles ContestEdit_PicturesListview.DragEnter
-        ' Copy is offered for file or HTML data; the DragDrop handler reads the Text of an HTML
-        ' drop, or else the first dropped file, so the two handlers have to be changed together.
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        ' Copy is offered for file, HTML or text data; the DragDrop handler reads the Text of an
+        ' HTML or text drop, or else the first dropped file, so the two handlers have to be changed
+        ' together.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -578,7 +579,7 @@ Public Class Edit_Contest
     End Sub
 
     Private Sub ContestEdit_MusicListview_DragEnter(sender As Object, e As DragEventArgs) Handles ContestEdit_MusicListview.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -626,7 +627,7 @@ Public Class Edit_Contest
     End Sub
 
     Private Sub ContestEdit_VideosListview_DragEnter(sender As Object, e As DragEventArgs) Handles ContestEdit_VideosListview.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None

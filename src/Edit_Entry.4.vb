@@ -444,8 +444,8 @@ Partial Public Class Edit_Entry
     End Sub
 
     Private Sub EntryEdit_PicturesListview_DragEnter(sender As Object, e As DragEventArgs) Handles EntryEdit_PicturesListview.DragEnter
-        ' Only file lists and HTML get the Copy effect; any other data is refused at drop time.
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        ' Only file lists, HTML and text get the Copy effect; any other data is refused at drop time.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
 
             e.Effect = DragDropEffects.Copy
         Else

@@ -185,11 +185,11 @@ Partial Public Class Edit_Entry
     End Sub
 
     ''' <summary>
-    ''' Only file drops and HTML get the copy effect. Any other data gets None, and WinForms then
+    ''' Only file drops, HTML and text get the copy effect. Any other data gets None, and WinForms then
     ''' refuses the drop, so DragDrop never runs for it.
     ''' </summary>
     Private Sub EntryEdit_VideosListview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EntryEdit_VideosListview.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -248,11 +248,11 @@ Partial Public Class Edit_Entry
     End Sub
 
     ''' <summary>
-    ''' Only file drops and HTML get the copy effect. Any other data gets None, and WinForms then
+    ''' Only file drops, HTML and text get the copy effect. Any other data gets None, and WinForms then
     ''' refuses the drop, so DragDrop never runs for it.
     ''' </summary>
     Private Sub EntryEdit_MusicListview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EntryEdit_MusicListview.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None

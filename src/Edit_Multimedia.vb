@@ -152,9 +152,9 @@ Public Class Edit_Multimedia
     End Sub
 
     Private Sub MultimediaEdit_FilenameText_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MultimediaEdit_FilenameText.DragEnter
-        ' Only FileDrop or Html drags are accepted. A drag that carries plain text alone gets None
+        ' Only FileDrop, Html or Text drags are accepted. A drag that carries none of them gets None
         ' and never reaches DragDrop.
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -248,7 +248,7 @@ Public Class Edit_Multimedia
     Private Sub MultimediaEdit_PreviewPictureBox_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MultimediaEdit_PreviewPictureBox.DragEnter
         ' Same rule as the filename box, but only the Text format is read on drop, so dropped
         ' files alone change nothing here.
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None

@@ -422,7 +422,7 @@ Public Class Edit_Name
     End Sub
 
     Private Sub NameEdit_ImageURLTextBox_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NameEdit_ImageURLTextBox.DragEnter
-        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Then
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Or e.Data.GetDataPresent(DataFormats.Html) Or e.Data.GetDataPresent(DataFormats.Text) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None

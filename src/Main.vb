@@ -79,13 +79,13 @@ Public Class Main
 
         Main_MenuLinksToolStripMenuItem.DropDownItems.Clear()
         If My.Computer.FileSystem.FileExists(ESDirectoryPath() & "links.xml") Then
-            Dim x As New Xml.XmlTextReader(ESDirectoryPath() & "links.xml") With {.XmlResolver = Nothing}
-            While x.Read
-                If x.NodeType = Xml.XmlNodeType.Element AndAlso x.AttributeCount > 0 Then
-                    Main_MenuLinksToolStripMenuItem.DropDownItems.Add(x.GetAttribute("Name")).Tag = x.GetAttribute("URL")
-                End If
-            End While
-            x.Close()
+            Using x As New Xml.XmlTextReader(ESDirectoryPath() & "links.xml") With {.XmlResolver = Nothing}
+                While x.Read
+                    If x.NodeType = Xml.XmlNodeType.Element AndAlso x.AttributeCount > 0 Then
+                        Main_MenuLinksToolStripMenuItem.DropDownItems.Add(x.GetAttribute("Name")).Tag = x.GetAttribute("URL")
+                    End If
+                End While
+            End Using
         End If
     End Sub
 

@@ -51,7 +51,12 @@ Public Class RSSFeeds
         ' With no resolver, external DTDs and entities named in the feed are not fetched.
         RSSDoc.XmlResolver = Nothing
         ' Load the response stream into the XmlDocument
-        RSSDoc.Load(RSSMemStream)
+        ' The response is closed after it, also when the feed cannot be read.
+        Try
+            RSSDoc.Load(RSSMemStream)
+        Finally
+            Response.Close()
+        End Try
 
         ' Get a list of all item nodes
         Dim RSSTitleNodes As XmlNodeList = RSSDoc.SelectNodes("rss/channel/item")
