@@ -1,5 +1,5 @@
 ' Stand-in for the Windows shell's COM types (Shell, Folder and FolderItem of Shell32), which
-' GetInfoFromFile in src/ES5.3.vb uses to read a video's details. Mono has no COM, so
+' GetInfoFromFile in src/ES5.Multimedia.vb uses to read a video's details. Mono has no COM, so
 ' CreateObject("Shell.Application") makes this class of the program. It finds the folder and the
 ' file as the shell does, but cannot tell a video's length or bit rate (columns 27 and 28), so
 ' GetDetailsOf returns "" for them, as for every column.

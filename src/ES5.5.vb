@@ -1,2 +1,0 @@
-Partial Module ES5
-End Module
