@@ -1,6 +1,6 @@
 Public Class AdminTools
     Private Sub Tools_CreateSettingsINIToolStripButton_Click(sender As Object, e As EventArgs) Handles Tools_CreateSettingsINIToolStripButton.Click
-        ExportSetings()
+        ExportSettings()
     End Sub
 
     Private Sub AdminTools_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -35,18 +35,18 @@ Public Class AdminTools
         ES5.ReadAdminSettings()
 
         Versions_ApplicationTextBox.Text = ES5.VersionCheck(0)
-        ' Expects text with at least one dot and an integer after it, the form ExportSetings
+        ' Expects text with at least one dot and an integer after it, the form ExportSettings
         ' writes, e.g. "3.07" gives "3" and 7. A value outside the up-down's range (minimum 1)
         ' throws.
-        Dim t() As String = (ES5.VersionCheck(1)).Split(CChar("."))
-        Versions_BasicTextBox.Text = t(0)
-        Versions_BasicNumericUpDown.Value = CInt(t(1))
+        Dim versionparts() As String = ES5.VersionCheck(1).Split("."c)
+        Versions_BasicTextBox.Text = versionparts(0)
+        Versions_BasicNumericUpDown.Value = CInt(versionparts(1))
         Versions_UserNumericUpDown.Value = CInt(ES5.VersionCheck(2))
 
         NextContestDateTimePicker.Value = ES5.NextContestDate
     End Sub
 
-    Private Sub ExportSetings()
+    Private Sub ExportSettings()
         ' Written space-separated, not dotted: version 5.2.14 becomes "5 2 14".
         ES5.VersionCheck(0) = My.Application.Info.Version.Major & " " & My.Application.Info.Version.Minor & " " & My.Application.Info.Version.Build
         ' D2 pads the minor part to two digits: "3" and 7 give "3.07", which ImportSettings splits

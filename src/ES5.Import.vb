@@ -14,9 +14,7 @@ Partial Module ES5
     ''' Returns the text before the first comma, or the whole string when there is no comma.
     ''' </summary>
     Public Function GetSyntelestisSurname(thenamewithcomma As String) As String
-        Dim ContestArray() As String
-        ContestArray = thenamewithcomma.Split(","c)
-        Return ContestArray(0)
+        Return thenamewithcomma.Split(","c)(0)
 
     End Function
 
@@ -25,10 +23,10 @@ Partial Module ES5
     ''' "A,B,C" gives "B", and "A" gives "". Spaces after the comma are kept.
     ''' </summary>
     Public Function GetSyntelestisFirstname(thenamewithcomma As String) As String
-        Dim ContestArray() As String
-        ContestArray = thenamewithcomma.Split(","c)
-        If ContestArray.Count > 1 Then
-            Return ContestArray(1)
+        Dim nameparts() As String
+        nameparts = thenamewithcomma.Split(","c)
+        If nameparts.Count > 1 Then
+            Return nameparts(1)
         Else
             Return ""
         End If
@@ -42,15 +40,15 @@ Partial Module ES5
         If thesyntelestes.Length = 0 Then
             Return ""
         End If
-        Dim a As String = ""
+        Dim theresult As String = ""
         For i = 0 To thesyntelestes.Length - 1
             If i = 0 Then
-                a = thesyntelestes(i)
+                theresult = thesyntelestes(i)
             Else
-                a = a & "|" & thesyntelestes(i)
+                theresult = theresult & "|" & thesyntelestes(i)
             End If
         Next
-        Return a
+        Return theresult
     End Function
 
     ''' <summary>
@@ -60,33 +58,33 @@ Partial Module ES5
         If thesyntelestes.Items.Count = 0 Then
             Return ""
         End If
-        Dim a As String = ""
+        Dim theresult As String = ""
         For i = 0 To thesyntelestes.Items.Count - 1
             If i = 0 Then
-                a = thesyntelestes.Items.Item(i)
+                theresult = thesyntelestes.Items.Item(i)
             Else
-                a = a & "|" & thesyntelestes.Items.Item(i)
+                theresult = theresult & "|" & thesyntelestes.Items.Item(i)
             End If
         Next
-        Return a
+        Return theresult
     End Function
 
     Public Function CreateNameStringFromListview(thesyntelestes As ListView, indexcolumn As Byte) As String
         If thesyntelestes.Items.Count = 0 Then
             Return ""
         End If
-        Dim a As String = ""
+        Dim theresult As String = ""
         For i = 0 To thesyntelestes.Items.Count - 1
             If i = 0 Then
                 ' The text in the chosen column is used as an index into ES_Names, so it must be a
                 ' whole number within range. The IDs are joined with commas, not pipes. For
                 ' example, column texts "0" and "4" give ES_Names(0).ID & "," & ES_Names(4).ID.
-                a = ES_Names(thesyntelestes.Items.Item(i).SubItems(indexcolumn).Text).ID
+                theresult = ES_Names(thesyntelestes.Items.Item(i).SubItems(indexcolumn).Text).ID
             Else
-                a = a & "," & ES_Names(thesyntelestes.Items.Item(i).SubItems(indexcolumn).Text).ID
+                theresult = theresult & "," & ES_Names(thesyntelestes.Items.Item(i).SubItems(indexcolumn).Text).ID
             End If
         Next
-        Return a
+        Return theresult
     End Function
 
     Public Function CreateYoutubeEmbeddedCode(youtubeid As String, Optional startfrom As Integer = 0) As String

@@ -59,7 +59,7 @@ Partial Module ES5
                             ' is used.
                             Dim typesplit() As String = .Items(i).SubItems(2).Text.Split("|")
                             If typesplit(0) <> "" Then
-                                ' Emptied, not removed, as in PutMulltimediaIntoDatabase.
+                                ' Emptied, not removed, as in PutMultimediaIntoDatabase.
                                 ES_Links(typesplit(0)) = Nothing
                             Else
                                 'Do nothing (Just for the situation of the person adds an extra link and then deletes it in the same instance of Multimedia Edit)

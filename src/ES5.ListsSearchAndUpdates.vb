@@ -3,8 +3,6 @@ Imports System.Xml
 
 Partial Module ES5
 
-    'Base structures
-
     Public Sub ListsActions_DeleteMusic(thelist As ListView)
         With thelist
             If .SelectedItems.Count > 0 Then
@@ -543,13 +541,13 @@ Partial Module ES5
         Return "notexists"
     End Function
 
-    Public Sub FillLanguagesToList(themenu As ListView)
+    Public Sub FillLanguagesToList(thelist As ListView)
         If My.Computer.FileSystem.DirectoryExists(ESDirectoryPath() & "langs") Then
             Dim dir As New DirectoryInfo(ESDirectoryPath() & "langs")
             ' Only the top folder is searched. Dropping the last four characters, ".e5l", gives
             ' the language name.
             Dim fileL As System.IO.FileInfo() = dir.GetFiles("*.e5l", IO.SearchOption.TopDirectoryOnly)
-            With themenu
+            With thelist
                 .BeginUpdate()
                 .Items.Clear()
                 .SmallImageList = Main.FlagsSImageList

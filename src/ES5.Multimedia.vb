@@ -287,8 +287,7 @@ Partial Module ES5
 	''' </summary>
 	Public Function LocalImageDiskFree(ByVal thefilename As String) As Image
 		If My.Computer.FileSystem.FileExists(thefilename) Then
-			Dim toreturn As Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(thefilename)))
-			Return toreturn
+			Return Image.FromStream(New MemoryStream(File.ReadAllBytes(thefilename)))
 		Else
 			Return My.Resources.noimage1
 		End If
@@ -304,8 +303,8 @@ Partial Module ES5
 		'If the file is local (be it a file or a music or video), extension, size in kb (and in case of pictures their resolution is shown)
 		'If the file is remote, no further information can be queried
 		Dim tmpstring As String
-		Dim picmagassize As Integer
-		Dim piczgassize As Integer
+		Dim picwidth As Integer
+		Dim picheight As Integer
 		' Remote strings return before any file access, so no size or dimensions are read for
 		' them.
 		If IsURL(fileorurl) Then Return GetTranslationTranslatedTextFromID("@@noinfoavailableforremotefiles")
@@ -319,14 +318,13 @@ Partial Module ES5
 			If ispicture Then
 				' Dimensions are appended only when the image loads; otherwise the text ends at
 				' the size.
-				If GetImageDimensions(fileorurl, picmagassize, piczgassize) Then
-					tmpstring &= " \ " & picmagassize.ToString & "x" & piczgassize.ToString & " pixels"
+				If GetImageDimensions(fileorurl, picwidth, picheight) Then
+					tmpstring &= " \ " & picwidth.ToString & "x" & picheight.ToString & " pixels"
 				End If
 			End If
 
 			' Initialize a the important shell.dll values
 			If isvideo Then
-				Dim clsidShell32_Shell As New Guid("13709620-C279-11CE-A49E-444553540000")
 				Dim objShell As Shell32.Shell = CType(CreateObject("Shell.Application"), Shell32.Shell)
 
 				' Assign the directory to get the properties from

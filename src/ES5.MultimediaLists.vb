@@ -5,7 +5,7 @@ Partial Module ES5
     ''' ES_Multimedia, and "index|delete" or "index|deletefile" marks it for removal. Order is
     ''' renumbered from 0 over the kept rows in list order.
     ''' </summary>
-    Sub PutMulltimediaIntoDatabase(ByVal thelistview As ListView, ByVal source As String, ByVal type As Byte, Optional ByVal year As String = "", Optional ByVal country As String = "")
+    Sub PutMultimediaIntoDatabase(ByVal thelistview As ListView, ByVal source As String, ByVal type As Byte, Optional ByVal year As String = "", Optional ByVal country As String = "")
         With thelistview
             If .Items.Count > 0 Then
                 Dim order As Integer = 0

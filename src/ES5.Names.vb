@@ -46,7 +46,7 @@ Partial Module ES5
         If theidstring = "" Then Return ""
         Dim thearray() As String = theidstring.Split(",")
 
-        Return CStr(thearray(partnumberfrom0))
+        Return thearray(partnumberfrom0)
 
     End Function
 
@@ -124,7 +124,7 @@ Partial Module ES5
         Dim ratio As Decimal = orig.Width / orig.Height
         ' Width is fixed at 250 and height follows the aspect ratio: 1000x500 gives ratio 2, so
         ' 250x125.
-        Dim resized As Image = orig.GetThumbnailImage(250, CInt(CDec(250) / ratio), myCallBack, IntPtr.Zero)
+        Dim resized As Image = orig.GetThumbnailImage(250, CInt(250 / ratio), myCallBack, IntPtr.Zero)
         picWorks.Image = resized
 
         Dim bm As New Bitmap(picWorks.ClientSize.Width, picWorks.ClientSize.Height)
@@ -184,7 +184,7 @@ Partial Module ES5
             Return ""
         End Try
         ' 400x300 gives ratio 1.333, so the thumbnail is 100x75.
-        Dim resized As Image = orig.GetThumbnailImage(100, CInt(CDec(100) / ratio), myCallBack, IntPtr.Zero)
+        Dim resized As Image = orig.GetThumbnailImage(100, CInt(100 / ratio), myCallBack, IntPtr.Zero)
         picWorks.Image = resized
 
         Dim bm As New Bitmap(picWorks.ClientSize.Width, picWorks.ClientSize.Height)

@@ -62,14 +62,14 @@ Partial Module ES5
                             End If
                             If reader.Name = "Line" Then
                                 If reader.AttributeCount > 0 Then
-                                    Dim mid As String
-                                    Dim mtx As String
-                                    reader.MoveToAttribute("ID") : mid = reader.Value
-                                    reader.MoveToAttribute("Text") : mtx = reader.Value
+                                    Dim lineid As String
+                                    Dim linetext As String
+                                    reader.MoveToAttribute("ID") : lineid = reader.Value
+                                    reader.MoveToAttribute("Text") : linetext = reader.Value
                                     ' The English file was read first and holds every ID, so a
                                     ' translated line only fills in the text of an entry that already
                                     ' exists; IDs decide placement, not file order.
-                                    TranslationList(GetTranslationIndexByID(mid)).TranslatedText = mtx
+                                    TranslationList(GetTranslationIndexByID(lineid)).TranslatedText = linetext
                                 End If
                             End If
                         End If

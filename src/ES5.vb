@@ -210,8 +210,8 @@ Partial Module ES5
         WriteINI("Internal", "AutoCreateScoresheets", CInt(AutoCreateScoresheets), "settings.ini")
         WriteINI("Internal", "ShowThumbnailAsCover", CInt(ShowThumbnailAsCover), "settings.ini")
         WriteINI("Internal", "ShowPlaylistAfterAdd", CInt(ShowPlaylistAfterAdd), "settings.ini")
-        WriteINI("Internal", "DefaultVideo", CInt(DefaultVideoProgram), "settings.ini")
-        WriteINI("Internal", "DoubleClick", CInt(DoubleClickAction), "settings.ini")
+        WriteINI("Internal", "DefaultVideo", DefaultVideoProgram, "settings.ini")
+        WriteINI("Internal", "DoubleClick", DoubleClickAction, "settings.ini")
         WriteINI("Directories", "Pictures", DirForPic, "settings.ini")
         WriteINI("Directories", "Music", DirForMusic, "settings.ini")
         WriteINI("Directories", "Videos", DirForVideo, "settings.ini")
@@ -219,7 +219,7 @@ Partial Module ES5
         WriteINI("Directories", "KMPlayerDir", KMPlayerDir, "settings.ini")
         WriteINI("Directories", "BSPlayerDir", BSPlayerDir, "settings.ini")
         WriteINI("Font", "FontSettings", StringToFont.ConvertToString(LyricsFont), "settings.ini")
-        WriteINI("Font", "FontColor", CInt(LyricsColor.ToArgb), "settings.ini")
+        WriteINI("Font", "FontColor", LyricsColor.ToArgb, "settings.ini")
         WriteINI("Update", "NewVersion", CInt(CheckNewVersion), "settings.ini")
         WriteINI("Update", "NewVersionBasic", CInt(CheckNewVersionBasic), "settings.ini")
         WriteINI("Update", "NewVersionUser", CInt(CheckNewVersionUser), "settings.ini")
@@ -247,7 +247,6 @@ Partial Module ES5
         Return Left(WhatURL, Where)
     End Function
     Public Function SplitURLFile(ByVal WhatURL As String) As String
-        Dim Where As Integer = InStrRev(WhatURL, "\")
         ' With no backslash the whole string is returned as the file name.
         Return Right(WhatURL, Len(WhatURL) - Len(SplitURLDir(WhatURL)))
     End Function

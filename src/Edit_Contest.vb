@@ -237,7 +237,7 @@ Public Class Edit_Contest
                     .Items(.Items.Count - 1).SubItems.Add(Main.TempFilterAndSortListView.Items.Item(MyTempIndex).SubItems(1).Text)
                     ' The last argument to ConvertMultimediaDatastringToURL is 0 for pictures, 1
                     ' for music and 2 for videos. These are the same values ExportContestData
-                    ' passes to PutMulltimediaIntoDatabase for each list.
+                    ' passes to PutMultimediaIntoDatabase for each list.
                     .Items(.Items.Count - 1).Tag = ConvertMultimediaDatastringToURL(ES_Multimedia(CInt(Main.TempFilterAndSortListView.Items.Item(MyTempIndex).SubItems(1).Text)).Link, 0)
                 End With
             Next MyTempIndex
@@ -368,13 +368,13 @@ Public Class Edit_Contest
         PutLinksIntoDatabase(ContestEdit_LinksListview, "contest", ContestEdit_YearText.Text, "")
 
         'update the pictures list
-        PutMulltimediaIntoDatabase(ContestEdit_PicturesListview, "contest", 0, ContestEdit_YearText.Text, "")
+        PutMultimediaIntoDatabase(ContestEdit_PicturesListview, "contest", 0, ContestEdit_YearText.Text, "")
 
         'update the music list
-        PutMulltimediaIntoDatabase(ContestEdit_MusicListview, "contest", 1, ContestEdit_YearText.Text, "")
+        PutMultimediaIntoDatabase(ContestEdit_MusicListview, "contest", 1, ContestEdit_YearText.Text, "")
 
         'update the videos list
-        PutMulltimediaIntoDatabase(ContestEdit_VideosListview, "contest", 2, ContestEdit_YearText.Text, "")
+        PutMultimediaIntoDatabase(ContestEdit_VideosListview, "contest", 2, ContestEdit_YearText.Text, "")
 
         ExportAll("", "")
 

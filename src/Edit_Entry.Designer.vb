@@ -94,7 +94,7 @@ Partial Class Edit_Entry
         Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader12 = New System.Windows.Forms.ColumnHeader()
-        Me.ContestEdit_VideosToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.EntryEdit_VideosToolStrip = New System.Windows.Forms.ToolStrip()
         Me.EntryEdit_VideosAddToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_VideosEditToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_VideosDeleteToolStripButton = New System.Windows.Forms.ToolStripButton()
@@ -105,7 +105,7 @@ Partial Class Edit_Entry
         Me.ColumnHeader5 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader11 = New System.Windows.Forms.ColumnHeader()
-        Me.ContestEdit_MusicToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.EntryEdit_MusicToolStrip = New System.Windows.Forms.ToolStrip()
         Me.EntryEdit_MusicAddToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_MusicEditToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_MusicDeleteToolStripButton = New System.Windows.Forms.ToolStripButton()
@@ -116,7 +116,7 @@ Partial Class Edit_Entry
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader10 = New System.Windows.Forms.ColumnHeader()
-        Me.CountryEdit_PicturesToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.EntryEdit_PicturesToolStrip = New System.Windows.Forms.ToolStrip()
         Me.EntryEdit_PicturesAddToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_PicturesEditToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_PicturesDeleteToolStripButton = New System.Windows.Forms.ToolStripButton()
@@ -132,7 +132,7 @@ Partial Class Edit_Entry
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader13 = New System.Windows.Forms.ColumnHeader()
-        Me.CountryEdit_LinksToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.EntryEdit_LinksToolStrip = New System.Windows.Forms.ToolStrip()
         Me.EntryEdit_LinksAddToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_LinksEditToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.EntryEdit_LinksDeleteToolStripButton = New System.Windows.Forms.ToolStripButton()
@@ -159,17 +159,17 @@ Partial Class Edit_Entry
         Me.TabPage2.SuspendLayout()
         Me.TabPage3.SuspendLayout()
         Me.EditEntry_VideosGroupBox.SuspendLayout()
-        Me.ContestEdit_VideosToolStrip.SuspendLayout()
+        Me.EntryEdit_VideosToolStrip.SuspendLayout()
         Me.EditEntry_MusicGroupBox.SuspendLayout()
-        Me.ContestEdit_MusicToolStrip.SuspendLayout()
+        Me.EntryEdit_MusicToolStrip.SuspendLayout()
         Me.EditEntry_PicturesGroupBox.SuspendLayout()
-        Me.CountryEdit_PicturesToolStrip.SuspendLayout()
+        Me.EntryEdit_PicturesToolStrip.SuspendLayout()
         Me.TabPage4.SuspendLayout()
         Me.EntryEdit_RateGroupBox.SuspendLayout()
         CType(Me.StarPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.EntryEdit_RateTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.EditEntry_LinksGroupBox.SuspendLayout()
-        Me.CountryEdit_LinksToolStrip.SuspendLayout()
+        Me.EntryEdit_LinksToolStrip.SuspendLayout()
         Me.SuspendLayout()
         '
         'EditEntry_ToolStrip
@@ -955,7 +955,7 @@ Partial Class Edit_Entry
         'EditEntry_VideosGroupBox
         '
         Me.EditEntry_VideosGroupBox.Controls.Add(Me.EntryEdit_VideosListview)
-        Me.EditEntry_VideosGroupBox.Controls.Add(Me.ContestEdit_VideosToolStrip)
+        Me.EditEntry_VideosGroupBox.Controls.Add(Me.EntryEdit_VideosToolStrip)
         Me.EditEntry_VideosGroupBox.Location = New System.Drawing.Point(11, 398)
         Me.EditEntry_VideosGroupBox.Name = "EditEntry_VideosGroupBox"
         Me.EditEntry_VideosGroupBox.Size = New System.Drawing.Size(419, 190)
@@ -1000,14 +1000,14 @@ Partial Class Edit_Entry
         '
         Me.ColumnHeader12.Text = "@@startfrom"
         '
-        'ContestEdit_VideosToolStrip
+        'EntryEdit_VideosToolStrip
         '
-        Me.ContestEdit_VideosToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_VideosAddToolStripButton, Me.EntryEdit_VideosEditToolStripButton, Me.EntryEdit_VideosDeleteToolStripButton, Me.EntryEdit_VideosDownToolStripButton, Me.EntryEdit_VideosUpToolStripButton})
-        Me.ContestEdit_VideosToolStrip.Location = New System.Drawing.Point(3, 16)
-        Me.ContestEdit_VideosToolStrip.Name = "ContestEdit_VideosToolStrip"
-        Me.ContestEdit_VideosToolStrip.Size = New System.Drawing.Size(413, 25)
-        Me.ContestEdit_VideosToolStrip.TabIndex = 0
-        Me.ContestEdit_VideosToolStrip.Text = "ToolStrip4"
+        Me.EntryEdit_VideosToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_VideosAddToolStripButton, Me.EntryEdit_VideosEditToolStripButton, Me.EntryEdit_VideosDeleteToolStripButton, Me.EntryEdit_VideosDownToolStripButton, Me.EntryEdit_VideosUpToolStripButton})
+        Me.EntryEdit_VideosToolStrip.Location = New System.Drawing.Point(3, 16)
+        Me.EntryEdit_VideosToolStrip.Name = "EntryEdit_VideosToolStrip"
+        Me.EntryEdit_VideosToolStrip.Size = New System.Drawing.Size(413, 25)
+        Me.EntryEdit_VideosToolStrip.TabIndex = 0
+        Me.EntryEdit_VideosToolStrip.Text = "ToolStrip4"
         '
         'EntryEdit_VideosAddToolStripButton
         '
@@ -1067,7 +1067,7 @@ Partial Class Edit_Entry
         'EditEntry_MusicGroupBox
         '
         Me.EditEntry_MusicGroupBox.Controls.Add(Me.EntryEdit_MusicListview)
-        Me.EditEntry_MusicGroupBox.Controls.Add(Me.ContestEdit_MusicToolStrip)
+        Me.EditEntry_MusicGroupBox.Controls.Add(Me.EntryEdit_MusicToolStrip)
         Me.EditEntry_MusicGroupBox.Location = New System.Drawing.Point(11, 202)
         Me.EditEntry_MusicGroupBox.Name = "EditEntry_MusicGroupBox"
         Me.EditEntry_MusicGroupBox.Size = New System.Drawing.Size(419, 190)
@@ -1108,14 +1108,14 @@ Partial Class Edit_Entry
         Me.ColumnHeader11.Text = "ID"
         Me.ColumnHeader11.Width = 0
         '
-        'ContestEdit_MusicToolStrip
+        'EntryEdit_MusicToolStrip
         '
-        Me.ContestEdit_MusicToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_MusicAddToolStripButton, Me.EntryEdit_MusicEditToolStripButton, Me.EntryEdit_MusicDeleteToolStripButton, Me.EntryEdit_MusicDownToolStripButton, Me.EntryEdit_MusicUpToolStripButton})
-        Me.ContestEdit_MusicToolStrip.Location = New System.Drawing.Point(3, 16)
-        Me.ContestEdit_MusicToolStrip.Name = "ContestEdit_MusicToolStrip"
-        Me.ContestEdit_MusicToolStrip.Size = New System.Drawing.Size(413, 25)
-        Me.ContestEdit_MusicToolStrip.TabIndex = 0
-        Me.ContestEdit_MusicToolStrip.Text = "ToolStrip3"
+        Me.EntryEdit_MusicToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_MusicAddToolStripButton, Me.EntryEdit_MusicEditToolStripButton, Me.EntryEdit_MusicDeleteToolStripButton, Me.EntryEdit_MusicDownToolStripButton, Me.EntryEdit_MusicUpToolStripButton})
+        Me.EntryEdit_MusicToolStrip.Location = New System.Drawing.Point(3, 16)
+        Me.EntryEdit_MusicToolStrip.Name = "EntryEdit_MusicToolStrip"
+        Me.EntryEdit_MusicToolStrip.Size = New System.Drawing.Size(413, 25)
+        Me.EntryEdit_MusicToolStrip.TabIndex = 0
+        Me.EntryEdit_MusicToolStrip.Text = "ToolStrip3"
         '
         'EntryEdit_MusicAddToolStripButton
         '
@@ -1175,7 +1175,7 @@ Partial Class Edit_Entry
         'EditEntry_PicturesGroupBox
         '
         Me.EditEntry_PicturesGroupBox.Controls.Add(Me.EntryEdit_PicturesListview)
-        Me.EditEntry_PicturesGroupBox.Controls.Add(Me.CountryEdit_PicturesToolStrip)
+        Me.EditEntry_PicturesGroupBox.Controls.Add(Me.EntryEdit_PicturesToolStrip)
         Me.EditEntry_PicturesGroupBox.Location = New System.Drawing.Point(8, 6)
         Me.EditEntry_PicturesGroupBox.Name = "EditEntry_PicturesGroupBox"
         Me.EditEntry_PicturesGroupBox.Size = New System.Drawing.Size(425, 190)
@@ -1216,14 +1216,14 @@ Partial Class Edit_Entry
         Me.ColumnHeader10.Text = "ID"
         Me.ColumnHeader10.Width = 0
         '
-        'CountryEdit_PicturesToolStrip
+        'EntryEdit_PicturesToolStrip
         '
-        Me.CountryEdit_PicturesToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_PicturesAddToolStripButton, Me.EntryEdit_PicturesEditToolStripButton, Me.EntryEdit_PicturesDeleteToolStripButton, Me.EntryEdit_PicturesDownToolStripButton, Me.EntryEdit_PicturesUpToolStripButton})
-        Me.CountryEdit_PicturesToolStrip.Location = New System.Drawing.Point(3, 16)
-        Me.CountryEdit_PicturesToolStrip.Name = "CountryEdit_PicturesToolStrip"
-        Me.CountryEdit_PicturesToolStrip.Size = New System.Drawing.Size(419, 25)
-        Me.CountryEdit_PicturesToolStrip.TabIndex = 0
-        Me.CountryEdit_PicturesToolStrip.Text = "ToolStrip2"
+        Me.EntryEdit_PicturesToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_PicturesAddToolStripButton, Me.EntryEdit_PicturesEditToolStripButton, Me.EntryEdit_PicturesDeleteToolStripButton, Me.EntryEdit_PicturesDownToolStripButton, Me.EntryEdit_PicturesUpToolStripButton})
+        Me.EntryEdit_PicturesToolStrip.Location = New System.Drawing.Point(3, 16)
+        Me.EntryEdit_PicturesToolStrip.Name = "EntryEdit_PicturesToolStrip"
+        Me.EntryEdit_PicturesToolStrip.Size = New System.Drawing.Size(419, 25)
+        Me.EntryEdit_PicturesToolStrip.TabIndex = 0
+        Me.EntryEdit_PicturesToolStrip.Text = "ToolStrip2"
         '
         'EntryEdit_PicturesAddToolStripButton
         '
@@ -1340,7 +1340,7 @@ Partial Class Edit_Entry
         'EditEntry_LinksGroupBox
         '
         Me.EditEntry_LinksGroupBox.Controls.Add(Me.EntryEdit_LinksListview)
-        Me.EditEntry_LinksGroupBox.Controls.Add(Me.CountryEdit_LinksToolStrip)
+        Me.EditEntry_LinksGroupBox.Controls.Add(Me.EntryEdit_LinksToolStrip)
         Me.EditEntry_LinksGroupBox.Location = New System.Drawing.Point(8, 6)
         Me.EditEntry_LinksGroupBox.Name = "EditEntry_LinksGroupBox"
         Me.EditEntry_LinksGroupBox.Size = New System.Drawing.Size(430, 283)
@@ -1380,14 +1380,14 @@ Partial Class Edit_Entry
         '
         Me.ColumnHeader13.Width = 0
         '
-        'CountryEdit_LinksToolStrip
+        'EntryEdit_LinksToolStrip
         '
-        Me.CountryEdit_LinksToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_LinksAddToolStripButton, Me.EntryEdit_LinksEditToolStripButton, Me.EntryEdit_LinksDeleteToolStripButton, Me.EntryEdit_LinksDownToolStripButton, Me.EntryEdit_LinksUpToolStripButton})
-        Me.CountryEdit_LinksToolStrip.Location = New System.Drawing.Point(3, 16)
-        Me.CountryEdit_LinksToolStrip.Name = "CountryEdit_LinksToolStrip"
-        Me.CountryEdit_LinksToolStrip.Size = New System.Drawing.Size(424, 25)
-        Me.CountryEdit_LinksToolStrip.TabIndex = 0
-        Me.CountryEdit_LinksToolStrip.Text = "ToolStrip2"
+        Me.EntryEdit_LinksToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EntryEdit_LinksAddToolStripButton, Me.EntryEdit_LinksEditToolStripButton, Me.EntryEdit_LinksDeleteToolStripButton, Me.EntryEdit_LinksDownToolStripButton, Me.EntryEdit_LinksUpToolStripButton})
+        Me.EntryEdit_LinksToolStrip.Location = New System.Drawing.Point(3, 16)
+        Me.EntryEdit_LinksToolStrip.Name = "EntryEdit_LinksToolStrip"
+        Me.EntryEdit_LinksToolStrip.Size = New System.Drawing.Size(424, 25)
+        Me.EntryEdit_LinksToolStrip.TabIndex = 0
+        Me.EntryEdit_LinksToolStrip.Text = "ToolStrip2"
         '
         'EntryEdit_LinksAddToolStripButton
         '
@@ -1497,16 +1497,16 @@ Partial Class Edit_Entry
         Me.TabPage3.ResumeLayout(False)
         Me.EditEntry_VideosGroupBox.ResumeLayout(False)
         Me.EditEntry_VideosGroupBox.PerformLayout()
-        Me.ContestEdit_VideosToolStrip.ResumeLayout(False)
-        Me.ContestEdit_VideosToolStrip.PerformLayout()
+        Me.EntryEdit_VideosToolStrip.ResumeLayout(False)
+        Me.EntryEdit_VideosToolStrip.PerformLayout()
         Me.EditEntry_MusicGroupBox.ResumeLayout(False)
         Me.EditEntry_MusicGroupBox.PerformLayout()
-        Me.ContestEdit_MusicToolStrip.ResumeLayout(False)
-        Me.ContestEdit_MusicToolStrip.PerformLayout()
+        Me.EntryEdit_MusicToolStrip.ResumeLayout(False)
+        Me.EntryEdit_MusicToolStrip.PerformLayout()
         Me.EditEntry_PicturesGroupBox.ResumeLayout(False)
         Me.EditEntry_PicturesGroupBox.PerformLayout()
-        Me.CountryEdit_PicturesToolStrip.ResumeLayout(False)
-        Me.CountryEdit_PicturesToolStrip.PerformLayout()
+        Me.EntryEdit_PicturesToolStrip.ResumeLayout(False)
+        Me.EntryEdit_PicturesToolStrip.PerformLayout()
         Me.TabPage4.ResumeLayout(False)
         Me.EntryEdit_RateGroupBox.ResumeLayout(False)
         Me.EntryEdit_RateGroupBox.PerformLayout()
@@ -1514,8 +1514,8 @@ Partial Class Edit_Entry
         CType(Me.EntryEdit_RateTrackBar, System.ComponentModel.ISupportInitialize).EndInit()
         Me.EditEntry_LinksGroupBox.ResumeLayout(False)
         Me.EditEntry_LinksGroupBox.PerformLayout()
-        Me.CountryEdit_LinksToolStrip.ResumeLayout(False)
-        Me.CountryEdit_LinksToolStrip.PerformLayout()
+        Me.EntryEdit_LinksToolStrip.ResumeLayout(False)
+        Me.EntryEdit_LinksToolStrip.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

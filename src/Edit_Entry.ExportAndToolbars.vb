@@ -118,9 +118,9 @@ Partial Public Class Edit_Entry
         ' Links and media are keyed by year and country, not by the entry id. The numbers 0, 1 and
         ' 2 select pictures, music and videos.
         PutLinksIntoDatabase(EntryEdit_LinksListview, "entry", EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
-        PutMulltimediaIntoDatabase(EntryEdit_PicturesListview, "entry", 0, EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
-        PutMulltimediaIntoDatabase(EntryEdit_MusicListview, "entry", 1, EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
-        PutMulltimediaIntoDatabase(EntryEdit_VideosListview, "entry", 2, EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
+        PutMultimediaIntoDatabase(EntryEdit_PicturesListview, "entry", 0, EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
+        PutMultimediaIntoDatabase(EntryEdit_MusicListview, "entry", 1, EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
+        PutMultimediaIntoDatabase(EntryEdit_VideosListview, "entry", 2, EntryEdit_YearTextBox.Text, EntryEdit_CountriesComboBox.GetItemText(EntryEdit_CountriesComboBox.SelectedItem))
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -230,7 +230,7 @@ Partial Public Class Edit_Entry
 
 #End Region
 
-#Region "Toolbar buttons (wrote at the end)"
+#Region "Toolbar buttons"
 
 #Region "Artists"
 

@@ -152,34 +152,34 @@ Partial Public Class Edit_Entry
         EntryEdit_SongTitleTextBox.Text = ES_Entries(theid).SongTitle
         If GetHowManyNames(ES_Entries(theid).Artists) > 0 Then
             For i = 0 To GetHowManyNames(ES_Entries(theid).Artists) - 1
-                ' a is the position in ES_Names resolved from the stored name ID. The third column
-                ' keeps that position, not the ID, so code reading it back must index ES_Names
-                ' with it directly.
-                Dim a As Integer = GetNameIndexByID(GetNameSpecificPartID(ES_Entries(theid).Artists, i))
+                ' nameindex is the position in ES_Names resolved from the stored name ID. The third
+                ' column keeps that position, not the ID, so code reading it back must index
+                ' ES_Names with it directly.
+                Dim nameindex As Integer = GetNameIndexByID(GetNameSpecificPartID(ES_Entries(theid).Artists, i))
                 With EntryEdit_ArtistsListView
-                    .Items.Add(ES_Names(a).Surname)
-                    .Items(.Items.Count - 1).SubItems.Add(ES_Names(a).FirstName)
-                    .Items(.Items.Count - 1).SubItems.Add(a)
+                    .Items.Add(ES_Names(nameindex).Surname)
+                    .Items(.Items.Count - 1).SubItems.Add(ES_Names(nameindex).FirstName)
+                    .Items(.Items.Count - 1).SubItems.Add(nameindex)
                 End With
             Next
         End If
         If GetHowManyNames(ES_Entries(theid).Composers) > 0 Then
             For i = 0 To GetHowManyNames(ES_Entries(theid).Composers) - 1
-                Dim a As Integer = GetNameIndexByID(GetNameSpecificPartID(ES_Entries(theid).Composers, i))
+                Dim nameindex As Integer = GetNameIndexByID(GetNameSpecificPartID(ES_Entries(theid).Composers, i))
                 With EntryEdit_ComposersListView
-                    .Items.Add(ES_Names(a).Surname)
-                    .Items(.Items.Count - 1).SubItems.Add(ES_Names(a).FirstName)
-                    .Items(.Items.Count - 1).SubItems.Add(a)
+                    .Items.Add(ES_Names(nameindex).Surname)
+                    .Items(.Items.Count - 1).SubItems.Add(ES_Names(nameindex).FirstName)
+                    .Items(.Items.Count - 1).SubItems.Add(nameindex)
                 End With
             Next
         End If
         If GetHowManyNames(ES_Entries(theid).Lyricists) > 0 Then
             For i = 0 To GetHowManyNames(ES_Entries(theid).Lyricists) - 1
-                Dim a As Integer = GetNameIndexByID(GetNameSpecificPartID(ES_Entries(theid).Lyricists, i))
+                Dim nameindex As Integer = GetNameIndexByID(GetNameSpecificPartID(ES_Entries(theid).Lyricists, i))
                 With EntryEdit_LyricistsListView
-                    .Items.Add(ES_Names(a).Surname)
-                    .Items(.Items.Count - 1).SubItems.Add(ES_Names(a).FirstName)
-                    .Items(.Items.Count - 1).SubItems.Add(a)
+                    .Items.Add(ES_Names(nameindex).Surname)
+                    .Items(.Items.Count - 1).SubItems.Add(ES_Names(nameindex).FirstName)
+                    .Items(.Items.Count - 1).SubItems.Add(nameindex)
                 End With
             Next
         End If

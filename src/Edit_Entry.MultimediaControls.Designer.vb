@@ -21,7 +21,7 @@ Partial Class Edit_Entry
     Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ContestEdit_VideosToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_VideosToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents EntryEdit_VideosAddToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_VideosEditToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_VideosDeleteToolStripButton As System.Windows.Forms.ToolStripButton
@@ -32,7 +32,7 @@ Partial Class Edit_Entry
     Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ContestEdit_MusicToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_MusicToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents EntryEdit_MusicAddToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_MusicEditToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_MusicDeleteToolStripButton As System.Windows.Forms.ToolStripButton
@@ -43,7 +43,7 @@ Partial Class Edit_Entry
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents CountryEdit_PicturesToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_PicturesToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents EntryEdit_PicturesAddToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_PicturesEditToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_PicturesDeleteToolStripButton As System.Windows.Forms.ToolStripButton

@@ -9,7 +9,7 @@ Partial Class Edit_Entry
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents CountryEdit_LinksToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents EntryEdit_LinksToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents EntryEdit_LinksAddToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_LinksEditToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EntryEdit_LinksDeleteToolStripButton As System.Windows.Forms.ToolStripButton

@@ -132,7 +132,7 @@ Public Class Edit_Multimedia
     End Sub
 
     Private Sub MultimediaEdit_FilenameText_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MultimediaEdit_FilenameText.DragDrop
-        Dim ad() As String
+        Dim droppedFilePaths() As String
         'Text
         If e.Data.GetDataPresent(DataFormats.Text) Then
             Me.Cursor = Cursors.WaitCursor
@@ -143,9 +143,9 @@ Public Class Edit_Multimedia
         'File(s)
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             Me.Cursor = Cursors.WaitCursor
-            ad = e.Data.GetData(DataFormats.FileDrop)
+            droppedFilePaths = e.Data.GetData(DataFormats.FileDrop)
             ' Only the first of several dropped files is used.
-            MultimediaEdit_FilenameText.Text = ad(0)
+            MultimediaEdit_FilenameText.Text = droppedFilePaths(0)
             MultimediaEdit_FilenameText.Focus()
             Me.Cursor = Cursors.Default
         End If

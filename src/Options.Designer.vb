@@ -63,7 +63,7 @@ Partial Class Options
         Me.Options_SettingPlayerVLCTextBox = New System.Windows.Forms.TextBox()
         Me.Options_SettingPlayerVLCRadioButton = New System.Windows.Forms.RadioButton()
         Me.Options_LinksTabPage = New System.Windows.Forms.TabPage()
-        Me.Options_SetingLinksDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Options_SettingLinksDataGridView = New System.Windows.Forms.DataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Options_LanguagesTabPage = New System.Windows.Forms.TabPage()
@@ -82,7 +82,7 @@ Partial Class Options
         Me.Options_DirectoriesTabPage.SuspendLayout()
         Me.Options_PlayersTabPage.SuspendLayout()
         Me.Options_LinksTabPage.SuspendLayout()
-        CType(Me.Options_SetingLinksDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Options_SettingLinksDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Options_LanguagesTabPage.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -488,7 +488,7 @@ Partial Class Options
         '
         'Options_LinksTabPage
         '
-        Me.Options_LinksTabPage.Controls.Add(Me.Options_SetingLinksDataGridView)
+        Me.Options_LinksTabPage.Controls.Add(Me.Options_SettingLinksDataGridView)
         Me.Options_LinksTabPage.ImageIndex = 3
         Me.Options_LinksTabPage.Location = New System.Drawing.Point(4, 23)
         Me.Options_LinksTabPage.Name = "Options_LinksTabPage"
@@ -498,15 +498,15 @@ Partial Class Options
         Me.Options_LinksTabPage.Text = "TabPage1"
         Me.Options_LinksTabPage.UseVisualStyleBackColor = True
         '
-        'Options_SetingLinksDataGridView
+        'Options_SettingLinksDataGridView
         '
-        Me.Options_SetingLinksDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.Options_SetingLinksDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2})
-        Me.Options_SetingLinksDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Options_SetingLinksDataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.Options_SetingLinksDataGridView.Name = "Options_SetingLinksDataGridView"
-        Me.Options_SetingLinksDataGridView.Size = New System.Drawing.Size(434, 354)
-        Me.Options_SetingLinksDataGridView.TabIndex = 1
+        Me.Options_SettingLinksDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.Options_SettingLinksDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2})
+        Me.Options_SettingLinksDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Options_SettingLinksDataGridView.Location = New System.Drawing.Point(3, 3)
+        Me.Options_SettingLinksDataGridView.Name = "Options_SettingLinksDataGridView"
+        Me.Options_SettingLinksDataGridView.Size = New System.Drawing.Size(434, 354)
+        Me.Options_SettingLinksDataGridView.TabIndex = 1
         '
         'Column1
         '
@@ -615,7 +615,7 @@ Partial Class Options
         Me.Options_PlayersTabPage.ResumeLayout(False)
         Me.Options_PlayersTabPage.PerformLayout()
         Me.Options_LinksTabPage.ResumeLayout(False)
-        CType(Me.Options_SetingLinksDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Options_SettingLinksDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Options_LanguagesTabPage.ResumeLayout(False)
         Me.Options_LanguagesTabPage.PerformLayout()
         Me.ToolStrip1.ResumeLayout(False)
@@ -657,7 +657,7 @@ Partial Class Options
     Friend WithEvents Options_SettingPlayerVLCFindButton As System.Windows.Forms.Button
     Friend WithEvents Options_SettingPlayerVLCTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Options_SettingPlayerVLCRadioButton As System.Windows.Forms.RadioButton
-    Friend WithEvents Options_SetingLinksDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Options_SettingLinksDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Options_FolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog

@@ -58,7 +58,7 @@ Public Class Options
 
     Private Sub LinksWrite()
         Dim NeedToWrite As Boolean = False, i As Integer
-        With Options_SetingLinksDataGridView
+        With Options_SettingLinksDataGridView
             ' The grid keeps a trailing new-entry row, so a count of 1 means no real links. The
             ' loop ends at Count - 2 to skip that row.
             If .Rows.Count > 1 Then
@@ -98,7 +98,7 @@ Public Class Options
         End With
     End Sub
     Private Sub LinksRead()
-        With Options_SetingLinksDataGridView
+        With Options_SettingLinksDataGridView
             .Rows.Clear()
             If My.Computer.FileSystem.FileExists(ESDirectoryPath() & "links.xml") Then
                 ' Using closes the file even when it cannot be read.
@@ -307,7 +307,7 @@ Public Class Options
             MsgBox(GetTranslationTranslatedTextFromID("@@invalidfolder"), MsgBoxStyle.Critical, GetTranslationTranslatedTextFromID("@@error"))
             Return True
         Else
-            With Options_SetingLinksDataGridView
+            With Options_SettingLinksDataGridView
                 If .Rows.Count > 1 Then
                     For i = 0 To .Rows.Count - 2
                         If (.Item(0, i).Value = "" And .Item(1, i).Value <> "") Or (.Item(1, i).Value = "" And .Item(0, i).Value <> "") Then
@@ -413,8 +413,8 @@ Public Class Options
         Options_SettingPlayerOtherRadioButton.Text = GetTranslationTranslatedTextFromID("@@other")
 
         Options_TabControl.TabPages(3).Text = GetTranslationOriginalTextFromID("@@links")
-        Options_SetingLinksDataGridView.Columns(0).HeaderText = GetTranslationTranslatedTextFromID("@@title")
-        Options_SetingLinksDataGridView.Columns(1).HeaderText = GetTranslationTranslatedTextFromID("@@link")
+        Options_SettingLinksDataGridView.Columns(0).HeaderText = GetTranslationTranslatedTextFromID("@@title")
+        Options_SettingLinksDataGridView.Columns(1).HeaderText = GetTranslationTranslatedTextFromID("@@link")
 
         Options_TabControl.TabPages(4).Text = GetTranslationOriginalTextFromID("@@languages")
         OptionsMenu_Languages_EditToolStripButton.ToolTipText = GetTranslationTranslatedTextFromID("@@editactivelanguage")

@@ -55,7 +55,7 @@ Partial Class Playlist
         Me.ColumnHeader10 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader8 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.Playlists_PlasylistOptionsToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.Playlists_PlaylistOptionsToolStrip = New System.Windows.Forms.ToolStrip()
         Me.Playlists_CreatePictureSlideShowToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.Playlists_CreateMusicWinAmpPlaylistToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.Playlists_CreateVideoPlaylistToolStripButton = New System.Windows.Forms.ToolStripButton()
@@ -71,7 +71,7 @@ Partial Class Playlist
         Me.Playlists_FilterGroupBox.SuspendLayout()
         Me.Playlists_FilterOptionsToolStrip.SuspendLayout()
         Me.Playlists_PlaylistGroupBox.SuspendLayout()
-        Me.Playlists_PlasylistOptionsToolStrip.SuspendLayout()
+        Me.Playlists_PlaylistOptionsToolStrip.SuspendLayout()
         Me.SuspendLayout()
         '
         'Playlists_ToolStrip
@@ -307,7 +307,7 @@ Partial Class Playlist
         'Playlists_PlaylistGroupBox
         '
         Me.Playlists_PlaylistGroupBox.Controls.Add(Me.Playlists_PlaylistListView)
-        Me.Playlists_PlaylistGroupBox.Controls.Add(Me.Playlists_PlasylistOptionsToolStrip)
+        Me.Playlists_PlaylistGroupBox.Controls.Add(Me.Playlists_PlaylistOptionsToolStrip)
         Me.Playlists_PlaylistGroupBox.Dock = System.Windows.Forms.DockStyle.Right
         Me.Playlists_PlaylistGroupBox.Location = New System.Drawing.Point(483, 39)
         Me.Playlists_PlaylistGroupBox.Name = "Playlists_PlaylistGroupBox"
@@ -351,14 +351,14 @@ Partial Class Playlist
         '
         Me.ColumnHeader8.Text = "index"
         '
-        'Playlists_PlasylistOptionsToolStrip
+        'Playlists_PlaylistOptionsToolStrip
         '
-        Me.Playlists_PlasylistOptionsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Playlists_CreatePictureSlideShowToolStripButton, Me.Playlists_CreateMusicWinAmpPlaylistToolStripButton, Me.Playlists_CreateVideoPlaylistToolStripButton, Me.Playlists_CreateVideoWebPlaylistAsTableToolStripButton, Me.Playlists_CreateVideoYoutubePlaylistAsLinkToolStripButton, Me.Playlists_ClearListToolStripButton, Me.Playlists_MoveDownToolStripButton, Me.Playlists_MoveUpToolStripButton})
-        Me.Playlists_PlasylistOptionsToolStrip.Location = New System.Drawing.Point(3, 16)
-        Me.Playlists_PlasylistOptionsToolStrip.Name = "Playlists_PlasylistOptionsToolStrip"
-        Me.Playlists_PlasylistOptionsToolStrip.Size = New System.Drawing.Size(407, 25)
-        Me.Playlists_PlasylistOptionsToolStrip.TabIndex = 10
-        Me.Playlists_PlasylistOptionsToolStrip.Text = "ToolStrip2"
+        Me.Playlists_PlaylistOptionsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Playlists_CreatePictureSlideShowToolStripButton, Me.Playlists_CreateMusicWinAmpPlaylistToolStripButton, Me.Playlists_CreateVideoPlaylistToolStripButton, Me.Playlists_CreateVideoWebPlaylistAsTableToolStripButton, Me.Playlists_CreateVideoYoutubePlaylistAsLinkToolStripButton, Me.Playlists_ClearListToolStripButton, Me.Playlists_MoveDownToolStripButton, Me.Playlists_MoveUpToolStripButton})
+        Me.Playlists_PlaylistOptionsToolStrip.Location = New System.Drawing.Point(3, 16)
+        Me.Playlists_PlaylistOptionsToolStrip.Name = "Playlists_PlaylistOptionsToolStrip"
+        Me.Playlists_PlaylistOptionsToolStrip.Size = New System.Drawing.Size(407, 25)
+        Me.Playlists_PlaylistOptionsToolStrip.TabIndex = 10
+        Me.Playlists_PlaylistOptionsToolStrip.Text = "ToolStrip2"
         '
         'Playlists_CreatePictureSlideShowToolStripButton
         '
@@ -495,8 +495,8 @@ Partial Class Playlist
         Me.Playlists_FilterOptionsToolStrip.PerformLayout()
         Me.Playlists_PlaylistGroupBox.ResumeLayout(False)
         Me.Playlists_PlaylistGroupBox.PerformLayout()
-        Me.Playlists_PlasylistOptionsToolStrip.ResumeLayout(False)
-        Me.Playlists_PlasylistOptionsToolStrip.PerformLayout()
+        Me.Playlists_PlaylistOptionsToolStrip.ResumeLayout(False)
+        Me.Playlists_PlaylistOptionsToolStrip.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -526,7 +526,7 @@ Partial Class Playlist
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents Playlists_PlasylistOptionsToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents Playlists_PlaylistOptionsToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents Playlists_ClearListToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents Playlists_GoFrontButton As System.Windows.Forms.Button
     Friend WithEvents Playlists_GoBackButton As System.Windows.Forms.Button

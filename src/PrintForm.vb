@@ -104,7 +104,7 @@ Public Class PrintForm
         Dim Line As String
         Dim Font As String
         Dim Lyrics As String
-        Dim Q As Integer, W As Integer, E As Integer, R As Integer, T As Integer
+        Dim row As Integer
 
         ' The browser's Tag holds the index into ES_Entries, ES_Countries or ES_Contests,
         ' depending on the mode. The implicit conversion throws if the Tag is not a number.
@@ -310,19 +310,19 @@ Public Class PrintForm
                         Line = Line & "<th width=""5%""><div align=""right"">" & GetTranslationTranslatedTextFromID("@@points") & "</th>" & vbNewLine
                         Line = Line & "</tr>" & vbNewLine
 
-                        For Q = 0 To Main.TempFilterAndSortListView.Items.Count - 1
+                        For row = 0 To Main.TempFilterAndSortListView.Items.Count - 1
                             ' Rows with empty text are skipped. SubItems(1) holds the ES_Entries
                             ' index as text, and it is converted implicitly on every lookup.
-                            If Main.TempFilterAndSortListView.Items(Q).Text <> "" Then
+                            If Main.TempFilterAndSortListView.Items(row).Text <> "" Then
                                 Line = Line & "<tr>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Year & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Artists) & "</td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SemifinalPosition & "</div></td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SemifinalPoints & "</div></td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Year & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Artists) & "</td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SemifinalPosition & "</div></td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SemifinalPoints & "</div></td>" & vbNewLine
                                 Line = Line & "</tr>" & vbNewLine
                             End If
-                        Next Q
+                        Next row
 
                         Line = Line & "</table>" & vbNewLine
                         Line = Line & "</font>"
@@ -350,17 +350,17 @@ Public Class PrintForm
                         Line = Line & "<th width=""5%""><div align=""right"">" & GetTranslationTranslatedTextFromID("@@points") & "</th>" & vbNewLine
                         Line = Line & "</tr>" & vbNewLine
 
-                        For W = 0 To Main.TempFilterAndSortListView.Items.Count - 1
-                            If Main.TempFilterAndSortListView.Items(W).Text <> "" Then
+                        For row = 0 To Main.TempFilterAndSortListView.Items.Count - 1
+                            If Main.TempFilterAndSortListView.Items(row).Text <> "" Then
                                 Line = Line & "<tr>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(W).SubItems(1).Text).Year & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(W).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(W).SubItems(1).Text).Artists) & "</td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(W).SubItems(1).Text).FinalPosition & "</div></td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(W).SubItems(1).Text).FinalPoints & "</div></td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Year & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Artists) & "</td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).FinalPosition & "</div></td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).FinalPoints & "</div></td>" & vbNewLine
                                 Line = Line & "</tr>" & vbNewLine
                             End If
-                        Next W
+                        Next row
 
                         Line = Line & "</table>" & vbNewLine
                         Line = Line & "</font>"
@@ -435,23 +435,23 @@ Public Class PrintForm
 
                         ' Rows come out in the order the filter list holds them. The position
                         ' column is printed as given and not used for sorting.
-                        For Q = 0 To Main.TempFilterAndSortListView.Items.Count - 1
-                            If Main.TempFilterAndSortListView.Items(Q).Text <> "" Then
+                        For row = 0 To Main.TempFilterAndSortListView.Items.Count - 1
+                            If Main.TempFilterAndSortListView.Items(row).Text <> "" Then
                                 Line = Line & "<tr>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SemifinalPosition.ToString & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SemifinalPosition.ToString & "</td>" & vbNewLine
                                 ' With images enabled, each country name is preceded by its small
                                 ' flag. Otherwise only the name is printed.
                                 If OptImagesCheckBox.Checked = True Then
-                                    Line = Line & "<td><img name=""Flag of " & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & """ src=""" & ESDirectoryPath() & "Flags/S/" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & ".gif"" width=""27"" height=""18""> " & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & "</td>" & vbNewLine
+                                    Line = Line & "<td><img name=""Flag of " & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & """ src=""" & ESDirectoryPath() & "Flags/S/" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & ".gif"" width=""27"" height=""18""> " & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & "</td>" & vbNewLine
                                 Else
-                                    Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & "</td>" & vbNewLine
+                                    Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & "</td>" & vbNewLine
                                 End If
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Artists) & "</td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SemifinalPoints.ToString & "</div></td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Artists) & "</td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SemifinalPoints.ToString & "</div></td>" & vbNewLine
                                 Line = Line & "</tr>" & vbNewLine
                             End If
-                        Next Q
+                        Next row
 
                         Line = Line & "</table>" & vbNewLine
                     End If
@@ -476,21 +476,21 @@ Public Class PrintForm
                         Line = Line & "<th width=""5%""><div align=""right"">" & GetTranslationTranslatedTextFromID("@@points") & "</th>" & vbNewLine
                         Line = Line & "</tr>" & vbNewLine
 
-                        For Q = 0 To Main.TempFilterAndSortListView.Items.Count - 1
-                            If Main.TempFilterAndSortListView.Items(Q).Text <> "" Then
+                        For row = 0 To Main.TempFilterAndSortListView.Items.Count - 1
+                            If Main.TempFilterAndSortListView.Items(row).Text <> "" Then
                                 Line = Line & "<tr>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SemifinalPosition.ToString & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SemifinalPosition.ToString & "</td>" & vbNewLine
                                 If OptImagesCheckBox.Checked = True Then
-                                    Line = Line & "<td><img name=""Flag of " & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & """ src=""" & ESDirectoryPath() & "Flags/S/" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & ".gif"" width=""27"" height=""18""> " & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & "</td>" & vbNewLine
+                                    Line = Line & "<td><img name=""Flag of " & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & """ src=""" & ESDirectoryPath() & "Flags/S/" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & ".gif"" width=""27"" height=""18""> " & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & "</td>" & vbNewLine
                                 Else
-                                    Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & "</td>" & vbNewLine
+                                    Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & "</td>" & vbNewLine
                                 End If
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Artists) & "</td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SemifinalPoints.ToString & "</div></td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Artists) & "</td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SemifinalPoints.ToString & "</div></td>" & vbNewLine
                                 Line = Line & "</tr>" & vbNewLine
                             End If
-                        Next Q
+                        Next row
 
                         Line = Line & "</table>" & vbNewLine
                     End If
@@ -517,21 +517,21 @@ Public Class PrintForm
                         Line = Line & "<th width=""5%""><div align=""right"">" & GetTranslationTranslatedTextFromID("@@points") & "</th>" & vbNewLine
                         Line = Line & "</tr>" & vbNewLine
 
-                        For Q = 0 To Main.TempFilterAndSortListView.Items.Count - 1
-                            If Main.TempFilterAndSortListView.Items(Q).Text <> "" Then
+                        For row = 0 To Main.TempFilterAndSortListView.Items.Count - 1
+                            If Main.TempFilterAndSortListView.Items(row).Text <> "" Then
                                 Line = Line & "<tr>" & vbNewLine
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).FinalPosition.ToString & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).FinalPosition.ToString & "</td>" & vbNewLine
                                 If OptImagesCheckBox.Checked = True Then
-                                    Line = Line & "<td><img name=""Flag of " & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & """ src=""" & ESDirectoryPath() & "Flags/S/" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & ".gif"" width=""27"" height=""18""> " & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & "</td>" & vbNewLine
+                                    Line = Line & "<td><img name=""Flag of " & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & """ src=""" & ESDirectoryPath() & "Flags/S/" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & ".gif"" width=""27"" height=""18""> " & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & "</td>" & vbNewLine
                                 Else
-                                    Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Country & "</td>" & vbNewLine
+                                    Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Country & "</td>" & vbNewLine
                                 End If
-                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
-                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).Artists) & "</td>" & vbNewLine
-                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(Q).SubItems(1).Text).FinalPoints.ToString & "</div></td>" & vbNewLine
+                                Line = Line & "<td>" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).SongTitle & "</td>" & vbNewLine
+                                Line = Line & "<td>" & ConvertSyntelestisIDStringToNormalStringAll(ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).Artists) & "</td>" & vbNewLine
+                                Line = Line & "<td><div align=""right"">" & ES_Entries(Main.TempFilterAndSortListView.Items(row).SubItems(1).Text).FinalPoints.ToString & "</div></td>" & vbNewLine
                                 Line = Line & "</tr>" & vbNewLine
                             End If
-                        Next Q
+                        Next row
 
                         Line = Line & "</table>" & vbNewLine
                     End If

@@ -56,8 +56,8 @@ Public Class ToolTests
                    Forms.Options.Options_SettingDefVideoTextbox.Text = folder
                    Forms.Options.Options_SettingClockCheckBox.Checked = False
                    ' A row left empty is skipped, not refused.
-                   Forms.Options.Options_SetingLinksDataGridView.Rows.Add()
-                   Forms.Options.Options_SetingLinksDataGridView.Rows.Add("Eurovision", "www.eurovision.tv")
+                   Forms.Options.Options_SettingLinksDataGridView.Rows.Add()
+                   Forms.Options.Options_SettingLinksDataGridView.Rows.Add("Eurovision", "www.eurovision.tv")
                    Forms.Options.Options_MenuOKToolStripButton.PerformClick()
                    Forms.Options.Close()
                    Assert.Equal("Eurovision", Forms.Main.Main_MenuLinksToolStripMenuItem.DropDownItems(0).Text)
